@@ -1,0 +1,4 @@
+Partial Class D4156
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,877 @@
+Partial Public Class D4156
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This checks the reply to the last DC590B receive. A read failure ends the whole application
+    ''' at once through End. Otherwise the first character of strReadBuffer tells a missing board
+    ''' ("X") apart from no acknowledge ("N").
+    ''' </summary>
+    Private Sub TestDC590BStatus()
+        If DC590B.FTDIreceive(0) = "Read failed" Then
+            MsgBox("I/O error: DC590 board not responding", , "Error!")
+            End
+        ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "X" Then
+            MsgBox("OBDEREN4155 demo board not found!", , "Error!")
+        ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
+            MsgBox("OBDEREN4155 demo board did not ACK!" + vbCr + vbLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The board is polled on every tick, with the two reads run before Updateknobs.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Readall()
+        ReadIRQb()
+        Updateknobs()
+    End Sub
+
+    Private Sub checkboxInputUVCL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles checkboxInputUVCL.Click
+        Dim byteTemp As Byte
+
+        ' The other seven bits come from the text in textboxSubaddress0, not from the chip, so
+        ' that text must hold the register's current value. Text above FF makes the conversion to
+        ' Byte throw an OverflowException.
+        byteTemp = Val("&H" & textboxSubaddress0.Text)
+        If checkboxInputUVCL.Checked Then
+            ' Bit 7 of register 0 follows the checkbox and bits 6 to 0 pass through unchanged. For
+            ' example, 0x2A becomes 0xAA when checked.
+            byteTemp = byteTemp Or &H80
+        Else
+            byteTemp = byteTemp And &H7F
+        End If
+        ' Hex$ gives a single digit below 16, so the leading zero keeps the box at two digits. For
+        ' example, 0x0F shows as "0F".
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+
+        ' The send follows the text update, so the byte shown in textboxSubaddress0 is the one
+        ' this click produced.
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioLockoutID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioLockoutID.Click
+        Dim byteTemp As Byte
+
+        byteTemp = Val("&H" & textboxSubaddress0.Text)
+        If radioLockoutID.Checked Then
+            ' radioLockoutID and radioEnOTGwID share bit 5 of register 0. This one sets it and
+            ' radioEnOTGwID clears it; neither touches the other bits.
+            byteTemp = byteTemp Or &H20
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioEnOTGwID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioEnOTGwID.Click
+        Dim byteTemp As Byte
+
+        byteTemp = Val("&H" & textboxSubaddress0.Text)
+        If radioEnOTGwID.Checked Then
+            ' Clearing bit 5 with 0xDF undoes radioLockoutID. For example, 0xAF becomes 0x8F.
+            byteTemp = byteTemp And &HDF
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress0()
+    End Sub
+
+    ''' <summary>
+    ''' The USB current limit buttons write a code into bits 4 to 0 of register 0. Bits 7 to 5,
+    ''' which carry the UVCL and bit 5 options, are kept by the 0xE0 mask.
+    ''' </summary>
+    Private Sub radioU25mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU25mA.Click
+        Dim byteTemp As Byte
+
+        If radioU25mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            ' All five code bits must be cleared before the OR, because codes differ in more than
+            ' one bit. For example, 0x9F with radioU500mA gives 0x80 and then 0x81.
+            byteTemp = byteTemp And &HE0
+            ' The codes do not run in order of current. 0x00 goes with radioU100mA, 0x01 to 0x0E
+            ' step from radioU500mA up to radioU3000mA, and 0x0F goes with radioU25mA.
+            byteTemp = byteTemp Or &HF
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU100mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU100mA.Click
+        Dim byteTemp As Byte
+
+        If radioU100mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU500mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU500mA.Click
+        Dim byteTemp As Byte
+
+        If radioU500mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H1
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU600mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU600mA.Click
+        Dim byteTemp As Byte
+
+        If radioU600mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H2
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU700mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU700mA.Click
+        Dim byteTemp As Byte
+
+        If radioU700mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H3
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU800mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU800mA.Click
+        Dim byteTemp As Byte
+
+        If radioU800mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H4
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU900mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU900mA.Click
+        Dim byteTemp As Byte
+
+        If radioU900mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H5
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU1000mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU1000mA.Click
+        Dim byteTemp As Byte
+
+        If radioU1000mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H6
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU1250mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU1250mA.Click
+        Dim byteTemp As Byte
+
+        If radioU1250mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H7
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU1500mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU1500mA.Click
+        Dim byteTemp As Byte
+
+        If radioU1500mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H8
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU1750mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU1750mA.Click
+        Dim byteTemp As Byte
+
+        If radioU1750mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H9
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU2000mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU2000mA.Click
+        Dim byteTemp As Byte
+
+        If radioU2000mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HA
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU2250mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU2250mA.Click
+        Dim byteTemp As Byte
+
+        If radioU2250mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HB
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU2500mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU2500mA.Click
+        Dim byteTemp As Byte
+
+        If radioU2500mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HC
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU2750mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU2750mA.Click
+        Dim byteTemp As Byte
+
+        If radioU2750mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HD
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioU3000mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioU3000mA.Click
+        Dim byteTemp As Byte
+
+        If radioU3000mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HE
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    Private Sub radioUCLPROG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioUCLPROG1.Click
+        Dim byteTemp As Byte
+
+        If radioUCLPROG1.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress0.Text)
+            byteTemp = byteTemp And &HE0
+            ' radioUCLPROG1 is the only code with bit 4 set; every fixed limit fits in bits 3 to
+            ' 0.
+            byteTemp = byteTemp Or &H1F
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress0.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress0.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress0()
+    End Sub
+
+    ''' <summary>
+    ''' Bit 7 of register 1 selects the input: radioUSBInput sets it and radioWALLInput clears it,
+    ''' and bits 6 to 0 are kept.
+    ''' </summary>
+    Private Sub radioUSBInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioUSBInput.Click
+        Dim byteTemp As Byte
+
+        If radioUSBInput.Checked Then
+            ' The bits this button does not set come from the text in textboxSubaddress1, so that
+            ' text must hold the register's current value.
+            byteTemp = Val("&H" + textboxSubaddress1.Text)
+            byteTemp = byteTemp Or &H80
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioWALLInput_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioWALLInput.Click
+        Dim byteTemp As Byte
+
+        If radioWALLInput.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &H7F
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress1()
+    End Sub
+
+    ''' <summary>
+    ''' The four timer buttons write a two-bit code into bits 6 and 5 of register 1: radioTimer4 is
+    ''' 00, radioTimer8 is 01, radioTimer1 is 10 and radioTimer2 is 11.
+    ''' </summary>
+    Private Sub radioTimer8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioTimer8.Click
+        Dim byteTemp As Byte
+
+        If radioTimer8.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress1.Text)
+            ' 0x9F clears bits 6 and 5 before the OR, so an earlier timer code cannot leave a
+            ' stray bit. For example, 0xE5 becomes 0x85 and then 0xA5.
+            byteTemp = byteTemp And &H9F
+            byteTemp = byteTemp Or &H20
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioTimer4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioTimer4.Click
+        Dim byteTemp As Byte
+
+        If radioTimer4.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress1.Text)
+            ' Code 00 needs only the clear, with no OR after it.
+            byteTemp = byteTemp And &H9F
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioTimer2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioTimer2.Click
+        Dim byteTemp As Byte
+
+        If radioTimer2.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress1.Text)
+            ' ORing 0x60 sets both timer bits whatever they held, so no clearing is needed first.
+            ' For example, 0x25 becomes 0x65.
+            byteTemp = byteTemp Or &H60
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioTimer1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioTimer1.Click
+        Dim byteTemp As Byte
+
+        If radioTimer1.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &H9F
+            byteTemp = byteTemp Or &H40
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress1()
+    End Sub
+
+    ''' <summary>
+    ''' The WALL current limit buttons use the same codes as the USB buttons, but in bits 4 to 0 of
+    ''' register 1. The 0xE0 mask keeps the input select bit and both timer bits.
+    ''' </summary>
+    Private Sub radioW25mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW25mA.Click
+        Dim byteTemp As Byte
+
+        If radioW25mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HF
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW100mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW100mA.Click
+        Dim byteTemp As Byte
+
+        If radioW100mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW500mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW500mA.Click
+        Dim byteTemp As Byte
+
+        If radioW500mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H1
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW600mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW600mA.Click
+        Dim byteTemp As Byte
+
+        If radioW600mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H2
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW700mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW700mA.Click
+        Dim byteTemp As Byte
+
+        If radioW700mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H3
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW800mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW800mA.Click
+        Dim byteTemp As Byte
+
+        If radioW800mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H4
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW900mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW900mA.Click
+        Dim byteTemp As Byte
+
+        If radioW900mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H5
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW1000mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW1000mA.Click
+        Dim byteTemp As Byte
+
+        If radioW1000mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H6
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW1250mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW1250mA.Click
+        Dim byteTemp As Byte
+
+        If radioW1250mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H7
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW1500mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW1500mA.Click
+        Dim byteTemp As Byte
+
+        If radioW1500mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H8
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW1750mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW1750mA.Click
+        Dim byteTemp As Byte
+
+        If radioW1750mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H9
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW2000mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW2000mA.Click
+        Dim byteTemp As Byte
+
+        If radioW2000mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HA
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW2250mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW2250mA.Click
+        Dim byteTemp As Byte
+
+        If radioW2250mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HB
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW2500mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW2500mA.Click
+        Dim byteTemp As Byte
+
+        If radioW2500mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HC
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW2750mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW2750mA.Click
+        Dim byteTemp As Byte
+
+        If radioW2750mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HD
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioW3000mA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioW3000mA.Click
+        Dim byteTemp As Byte
+
+        If radioW3000mA.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &HE
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    Private Sub radioWCLPROG1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioWCLPROG1.Click
+        Dim byteTemp As Byte
+
+        If radioWCLPROG1.Checked Then
+            byteTemp = Val("&h" + textboxSubaddress1.Text)
+            byteTemp = byteTemp And &HE0
+            byteTemp = byteTemp Or &H1F
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress1.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress1.Text = Hex$(byteTemp)
+        End If
+        SendSubaddress1()
+    End Sub
+
+    ''' <summary>
+    ''' The charge current buttons write a code into bits 7 to 4 of register 2, and the 0x0F mask
+    ''' keeps bits 3 to 0.
+    ''' </summary>
+    Private Sub radioIcharge100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge100.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge100.Checked Then
+            ' The bits below the charge code come from the text in textboxSubaddress2, so that
+            ' text must hold the register's current value.
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            ' Code 0xF is all ones, so the OR alone sets it whatever the upper bits held. For
+            ' example, 0x35 becomes 0xF5.
+            byteTemp = byteTemp Or &HF0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    ''' <summary>
+    ''' Each button below radioIcharge100 is one code lower, from radioIcharge9375 at 0xE down to
+    ''' radioIcharge6875 at 0xA.
+    ''' </summary>
+    Private Sub radioIcharge9375_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge9375.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge9375.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            ' The upper nibble is cleared first because these codes differ in several bits. For
+            ' example, 0xF5 becomes 0x05 and then 0xE5.
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HE0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge8750_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge8750.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge8750.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HD0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge8125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge8125.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge8125.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HC0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge7500_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge7500.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge7500.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HB0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge6875_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge6875.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge6875.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HA0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+End Class
