@@ -23,8 +23,8 @@ Partial Public Class D4156
         ' QR command will read back 4 bytes
         ' Will read back Subaddress 0 first
         ' and Subaddress 5 last
-        OBDEREN4156SubAddress0 = Val("&H" & Left(DC590B.strReadBuffer, 2))
-        OBDEREN4156SubAddress5 = Val("&H" & Right(DC590B.strReadBuffer, 2))
+        OBDEREN4156SubAddress0 = Val("&H" & Strings.Left(DC590B.strReadBuffer, 2))
+        OBDEREN4156SubAddress5 = Val("&H" & Strings.Right(DC590B.strReadBuffer, 2))
         OBDEREN4156SubAddress5 = OBDEREN4156SubAddress5 Or &H40 ' Force OTG enable 1
 
         If OBDEREN4156SubAddress0 < 16 And OBDEREN4156SubAddress5 < 16 Then
@@ -100,13 +100,13 @@ Partial Public Class D4156
         Next LoopCounter
 
         If readsuccess = True Then
-            textboxSubaddress0.Text = Left(DC590B.strReadBuffer, 2)
+            textboxSubaddress0.Text = Strings.Left(DC590B.strReadBuffer, 2)
             textboxSubaddress1.Text = Mid(DC590B.strReadBuffer, 3, 2)
             textboxSubaddress2.Text = Mid(DC590B.strReadBuffer, 5, 2)
             textboxSubaddress3.Text = Mid(DC590B.strReadBuffer, 7, 2)
             textboxSubaddress4.Text = Mid(DC590B.strReadBuffer, 9, 2)
             textboxSubaddress5.Text = Mid(DC590B.strReadBuffer, 11, 2)
-            textboxSubaddress6.Text = Right(DC590B.strReadBuffer, 2)
+            textboxSubaddress6.Text = Strings.Right(DC590B.strReadBuffer, 2)
         End If
 
         Timer1.Enabled = True
@@ -595,7 +595,7 @@ Partial Public Class D4156
         DC590B.FTDIsend("MX") ' Clear out Buffer just in case
         DC590B.FTDIsend("sSC1Rp")
         DC590B.FTDIreceive(2)
-        Dim hexdata As Byte = Val("&H" & Left(DC590B.strReadBuffer, 2))
+        Dim hexdata As Byte = Val("&H" & Strings.Left(DC590B.strReadBuffer, 2))
         DC590B.FTDIsend("MI") ' Set up for ASCII output display
 
         If (hexdata And &H8) = 0 Then
