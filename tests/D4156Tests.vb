@@ -42,16 +42,7 @@ Public Class D4156Tests
     Public Sub Register0ClicksWriteTheirFieldAndKeepTheOthers()
         Dim w = Start()
 
-        UserClick(w.radioU500mA)
-        Assert.Equal("01", Board("12", 0))
-        UserClick(w.checkboxInputUVCL)
-        Assert.Equal("81", Board("12", 0))
-        UserClick(w.radioLockoutID)
-        Assert.Equal("A1", Board("12", 0))
-        UserClick(w.radioUCLPROG1)
-        Assert.Equal("BF", Board("12", 0))
-        UserClick(w.radioEnOTGwID)
-        Assert.Equal("9F", Board("12", 0))
+        ClicksWrite(0, (w.radioU500mA, "01"), (w.checkboxInputUVCL, "81"), (w.radioLockoutID, "A1"), (w.radioUCLPROG1, "BF"), (w.radioEnOTGwID, "9F"))
         Poll()
         Assert.True(w.radioUCLPROG1.Checked AndAlso w.checkboxInputUVCL.Checked AndAlso w.radioEnOTGwID.Checked)
     End Sub
@@ -60,46 +51,21 @@ Public Class D4156Tests
     Public Sub Register1ClicksWriteTheirFieldAndKeepTheOthers()
         Dim w = Start()
 
-        UserClick(w.radioW3000mA)
-        Assert.Equal("0E", Board("12", 1))
-        UserClick(w.radioUSBInput)
-        Assert.Equal("8E", Board("12", 1))
-        UserClick(w.radioTimer8)
-        Assert.Equal("AE", Board("12", 1))
-        UserClick(w.radioTimer2)
-        Assert.Equal("EE", Board("12", 1))
-        UserClick(w.radioTimer1)
-        Assert.Equal("CE", Board("12", 1))
-        UserClick(w.radioWALLInput)
-        Assert.Equal("4E", Board("12", 1))
+        ClicksWrite(1, (w.radioW3000mA, "0E"), (w.radioUSBInput, "8E"), (w.radioTimer8, "AE"), (w.radioTimer2, "EE"), (w.radioTimer1, "CE"), (w.radioWALLInput, "4E"))
     End Sub
 
     <Fact>
     Public Sub Register2ClicksWriteTheirFieldAndKeepTheOthers()
         Dim w = Start()
 
-        UserClick(w.radioIcharge5000)
-        Assert.Equal("74", Board("12", 2))
-        UserClick(w.radioVFLOAT415)
-        Assert.Equal("78", Board("12", 2))
-        UserClick(w.radioCXSET2)
-        Assert.Equal("7A", Board("12", 2))
-        UserClick(w.radioIcharge6250)
-        Assert.Equal("9A", Board("12", 2))
-        UserClick(w.radioIcharge0000)
-        Assert.Equal("0A", Board("12", 2))
+        ClicksWrite(2, (w.radioIcharge5000, "74"), (w.radioVFLOAT415, "78"), (w.radioCXSET2, "7A"), (w.radioIcharge6250, "9A"), (w.radioIcharge0000, "0A"))
     End Sub
 
     <Fact>
     Public Sub Register6ClicksWriteTheirBitAndKeepTheOthers()
         Dim w = Start()
 
-        UserClick(w.checkboxUSERFORCEOTG)
-        Assert.Equal("FE", Board("12", 6))
-        UserClick(w.checkboxUNMASKCHARGER)
-        Assert.Equal("7E", Board("12", 6))
-        UserClick(w.checkboxUNMASKINPUTUVCL)
-        Assert.Equal("7A", Board("12", 6))
+        ClicksWrite(6, (w.checkboxUSERFORCEOTG, "FE"), (w.checkboxUNMASKCHARGER, "7E"), (w.checkboxUNMASKINPUTUVCL, "7A"))
         Poll()
         Assert.True(w.checkboxUSERFORCEOTG.Checked)
         Assert.False(w.checkboxUNMASKCHARGER.Checked)
@@ -175,9 +141,14 @@ Public Class D4156Tests
         Assert.True(w.radioLockoutID.Checked)
         Assert.True(w.radioW100mA.Checked)
         Assert.True(w.radioTimer1.Checked)
-        UserClick(w.radioU100mA)
-        Assert.Equal("E0", Board("12", 0))
-        UserClick(w.radioU25mA)
-        Assert.Equal("EF", Board("12", 0))
+        ClicksWrite(0, (w.radioU100mA, "E0"), (w.radioU25mA, "EF"))
+    End Sub
+
+    ''' <summary>Each click, in turn, must leave its register in the board as given.</summary>
+    Private Sub ClicksWrite(ByVal register As Integer, ByVal ParamArray steps As (Control, String)())
+        For Each stepDone In steps
+            UserClick(stepDone.Item1)
+            Assert.Equal(stepDone.Item2, Board("12", register))
+        Next
     End Sub
 End Class

@@ -32,16 +32,9 @@ Public Class DialogTests
         w.beta = 4000
         Dim dialog As New ManageBeta
         dialog.Show()
-        Dim message As Form = Nothing
-        Answer(Sub(f)
-                   message = f
-                   f.Close()
-               End Sub)
 
         dialog.textboxBeta.Text = ""
-        UserClick(dialog.buttonOK)
-
-        Assert.NotNull(message)
+        Assert.NotNull(ClickClosingTheMessage(dialog.buttonOK))
         Assert.False(dialog.IsDisposed)
         Assert.Equal(4000, w.beta)
         UserClick(dialog.buttonDefault)
@@ -79,17 +72,10 @@ Public Class DialogTests
         w.Rclprog1 = 2.0F
         Dim dialog As New ManageResistors
         dialog.Show()
-        Dim message As Form = Nothing
-        Answer(Sub(f)
-                   message = f
-                   f.Close()
-               End Sub)
 
         dialog.textboxRclprog2.Text = "1.5"
         dialog.textboxRprog.Text = "x"
-        UserClick(dialog.buttonOK)
-
-        Assert.NotNull(message)
+        Assert.NotNull(ClickClosingTheMessage(dialog.buttonOK))
         Assert.False(dialog.IsDisposed)
         Assert.Equal({2.0F, 1.21F, 0.499F}, {w.Rclprog1, w.Rclprog2, w.Rprog})
         UserClick(dialog.buttonDefault)
@@ -98,4 +84,15 @@ Public Class DialogTests
         Assert.Equal({1.21F, 1.21F, 0.499F}, {w.Rclprog1, w.Rclprog2, w.Rprog})
         Assert.Equal("1.21", w.TextBox2.Text)
     End Sub
+
+    ''' <summary>Clicks, closes the message that the click shows, and returns it.</summary>
+    Private Shared Function ClickClosingTheMessage(ByVal button As Control) As Form
+        Dim message As Form = Nothing
+        Answer(Sub(f)
+                   message = f
+                   f.Close()
+               End Sub)
+        UserClick(button)
+        Return message
+    End Function
 End Class
