@@ -4,8 +4,6 @@
 ' 12 is the OBDEREN4156 (registers 0 to 6); C0 is the DC590B's GPIO port, whose bit 3 of the
 ' first byte is the chip's INTbar pin. The file is read at each send and written back after a
 ' write.
-Imports System.Collections.Generic
-Imports System.Diagnostics
 Imports System.IO
 
 Namespace QuadeLia
@@ -80,6 +78,7 @@ Namespace QuadeLia
                             registerPointer = value
                             index = value
                         Else
+                            ' A pointer past the line's last byte wraps around to its first.
                             target(1 + index Mod (target.Length - 1)) = value.ToString("X2")
                             If target(0) = ChipAddr AndAlso index = 6 Then ReleaseINTbar(board)
                             index += 1
