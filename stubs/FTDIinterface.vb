@@ -46,7 +46,7 @@ Namespace QuadeLia
             Next
 
             Dim target As String() = Nothing
-            Dim addressNext, reading, dropped, written, pointerNext As Boolean
+            Dim addressNext, reading, chip, dropped, written, pointerNext As Boolean
             Dim index As Integer
             Dim i As Integer = 0
             While i < command.Length
@@ -69,8 +69,9 @@ Namespace QuadeLia
                             dropped = True
                         Else
                             reading = (value And 1) = 1
-                            pointerNext = (target(0) = ChipAddr) AndAlso Not reading
-                            index = If(target(0) = ChipAddr, registerPointer, 0)
+                            chip = (target(0) = ChipAddr)
+                            pointerNext = chip AndAlso Not reading
+                            index = If(chip, registerPointer, 0)
                         End If
                     ElseIf target IsNot Nothing AndAlso Not reading Then
                         If pointerNext Then
@@ -80,16 +81,16 @@ Namespace QuadeLia
                         Else
                             ' A pointer past the line's last byte wraps around to its first.
                             target(1 + index Mod (target.Length - 1)) = value.ToString("X2")
-                            If target(0) = ChipAddr AndAlso index = 6 Then ReleaseINTbar(board)
+                            If chip AndAlso index = 6 Then ReleaseINTbar(board)
                             index += 1
-                            If target(0) = ChipAddr Then registerPointer = index
+                            If chip Then registerPointer = index
                             written = True
                         End If
                     End If
                 ElseIf (c = "Q"c OrElse c = "R"c) AndAlso target IsNot Nothing AndAlso reading Then
                     replies &= target(1 + index Mod (target.Length - 1))
                     index += 1
-                    If target(0) = ChipAddr Then registerPointer = index
+                    If chip Then registerPointer = index
                 End If
             End While
 
