@@ -43,14 +43,14 @@ Partial Public Class D4156
 
             Dim OBDEREN4155NewData As New OBDEREN4155PersistentData
 
-            Dim inputstream As New FileStream("OBDEREN4156Data.dat", FileMode.Open)
-            Dim abf As New BinaryFormatter
-            OBDEREN4155NewData = abf.Deserialize(inputstream)
-            beta = OBDEREN4155NewData.Beta
-            Rclprog1 = OBDEREN4155NewData.RCLPROG1
-            Rclprog2 = OBDEREN4155NewData.RCLPROG2
-            Rprog = OBDEREN4155NewData.RPROG
-            inputstream.Close()
+            Using inputstream As New FileStream("OBDEREN4156Data.dat", FileMode.Open)
+                Dim abf As New BinaryFormatter
+                OBDEREN4155NewData = abf.Deserialize(inputstream)
+                beta = OBDEREN4155NewData.Beta
+                Rclprog1 = OBDEREN4155NewData.RCLPROG1
+                Rclprog2 = OBDEREN4155NewData.RCLPROG2
+                Rprog = OBDEREN4155NewData.RPROG
+            End Using
         End If
 
         updatecurrentlabels()

@@ -13,7 +13,7 @@ Partial Public Class D4156
         ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "X" Then
             MsgBox("OBDEREN4155 demo board not found!", , "Error!")
         ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
-            MsgBox("OBDEREN4155 demo board did not ACK!" + vbCr + vbLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!")
+            If MsgBox("OBDEREN4155 demo board did not ACK!" + vbCr + vbLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!") = MsgBoxResult.Cancel Then End
         End If
     End Sub
 
