@@ -5,6 +5,121 @@ Partial Public Class D4156
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The charge current buttons write a code into bits 7 to 4 of register 2, and the 0x0F mask
+    ''' keeps bits 3 to 0.
+    ''' </summary>
+    Private Sub radioIcharge100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge100.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge100.Checked Then
+            ' The bits below the charge code come from the text in textboxSubaddress2, so that
+            ' text must hold the register's current value.
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            ' Code 0xF is all ones, so the OR alone sets it whatever the upper bits held. For
+            ' example, 0x35 becomes 0xF5.
+            byteTemp = byteTemp Or &HF0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    ''' <summary>
+    ''' Each button below radioIcharge100 is one code lower, from radioIcharge9375 at 0xE down to
+    ''' radioIcharge6875 at 0xA.
+    ''' </summary>
+    Private Sub radioIcharge9375_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge9375.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge9375.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            ' The upper nibble is cleared first because these codes differ in several bits. For
+            ' example, 0xF5 becomes 0x05 and then 0xE5.
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HE0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge8750_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge8750.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge8750.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HD0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge8125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge8125.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge8125.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HC0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge7500_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge7500.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge7500.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HB0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    Private Sub radioIcharge6875_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radioIcharge6875.Click
+        Dim byteTemp As Byte
+
+        If radioIcharge6875.Checked Then
+            byteTemp = Val("&H" + textboxSubaddress2.Text)
+            byteTemp = byteTemp And &HF
+            byteTemp = byteTemp Or &HA0
+        End If
+        If byteTemp < 16 Then
+            textboxSubaddress2.Text = "0" + Hex$(byteTemp)
+        Else
+            textboxSubaddress2.Text = Hex$(byteTemp)
+        End If
+
+        SendSubaddress2()
+    End Sub
+
+    ''' <summary>
     ''' The charge current field is bits 7..4 of register 2. Going by the radio names, code 1 is
     ''' 1250 mA and each step adds 625 mA, so code 9 (&amp;H90) is 6250 mA; code 0 is the 0000
     ''' option. Bits 3..0 are taken from the textbox, so if the textbox differs from the chip, those

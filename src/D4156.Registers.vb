@@ -607,4 +607,29 @@ Partial Public Class D4156
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' This checks the reply to the last DC590B receive. A read failure ends the whole application
+    ''' at once through End. Otherwise the first character of strReadBuffer tells a missing board
+    ''' ("X") apart from no acknowledge ("N").
+    ''' </summary>
+    Private Sub TestDC590BStatus()
+        If DC590B.FTDIreceive(0) = "Read failed" Then
+            MsgBox("I/O error: DC590 board not responding", , "Error!")
+            End
+        ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "X" Then
+            MsgBox("OBDEREN4155 demo board not found!", , "Error!")
+        ElseIf Strings.Left(DC590B.strReadBuffer, 1) = "N" Then
+            If MsgBox("OBDEREN4155 demo board did not ACK!" + vbCr + vbLf + "Check device address ad click OK or Cancel to quit", MsgBoxStyle.OkCancel, "Error!") = MsgBoxResult.Cancel Then End
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The board is polled on every tick, with the two reads run before Updateknobs.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Readall()
+        ReadIRQb()
+        Updateknobs()
+    End Sub
 End Class
