@@ -622,7 +622,7 @@ Partial Public Class D4156
         ' ShowDialog blocks until ManageBeta closes, so the label reads beta after any change made
         ' there.
         newBetaForm.ShowDialog()
-        Label10.Text = "°C (ß = " & beta.ToString & ")"
+        labelBeta.Text = "°C (ß = " & beta.ToString & ")"
     End Sub
 
     ''' <summary>
@@ -632,7 +632,7 @@ Partial Public Class D4156
     ''' exception.
     ''' </summary>
     Public Sub updatecurrentlabels()
-        Label10.Text = "°C (ß = " & beta.ToString & ")"
+        labelBeta.Text = "°C (ß = " & beta.ToString & ")"
         radioUCLPROG1.Text = (Math.Round((1000 * (1.21F / Rclprog1)), 0)).ToString & "mA"
         radioU3000mA.Text = (Math.Round((3000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
         radioU2750mA.Text = (Math.Round((2750 * (1.21F / Rclprog2)), 0)).ToString & "mA"
@@ -670,11 +670,11 @@ Partial Public Class D4156
         radioW100mA.Text = (Math.Round((100 * (1.21F / Rclprog2)), 0)).ToString & "mA"
         radioW25mA.Text = (Math.Round((2.5 * (1.21F / Rclprog2)), 1)).ToString & "mA"
         ' For example, Rprog = 0.6 gives 1.2 / 0.6, which shows 2A.
-        Label13.Text = "100% = " & Math.Round(1.2 / Rprog, 2) & "A"
+        labelIchargeFullScale.Text = "100% = " & Math.Round(1.2 / Rprog, 2) & "A"
         ' These textboxes show the resistor values the labels above were computed from.
-        TextBox2.Text = Rclprog1.ToString
-        TextBox3.Text = Rclprog2.ToString
-        TextBox4.Text = Rprog.ToString
+        textboxRclprog1.Text = Rclprog1.ToString
+        textboxRclprog2.Text = Rclprog2.ToString
+        textboxRprog.Text = Rprog.ToString
 
 
     End Sub
@@ -695,7 +695,7 @@ Public Class OBDEREN4155PersistentData
         Public RPROG As Single
     End Class
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub buttonManageResistors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonManageResistors.Click
         Dim newresistorForm As New ManageResistors
         ' ShowDialog blocks until ManageResistors closes.
         newresistorForm.ShowDialog()

@@ -47,7 +47,7 @@ Partial Class D4156
         Me.radioU500mA = New System.Windows.Forms.RadioButton()
         Me.radioU100mA = New System.Windows.Forms.RadioButton()
         Me.groupICHARGE = New System.Windows.Forms.GroupBox()
-        Me.Label13 = New System.Windows.Forms.Label()
+        Me.labelIchargeFullScale = New System.Windows.Forms.Label()
         Me.radioIcharge100 = New System.Windows.Forms.RadioButton()
         Me.radioIcharge3750 = New System.Windows.Forms.RadioButton()
         Me.radioIcharge9375 = New System.Windows.Forms.RadioButton()
@@ -74,7 +74,7 @@ Partial Class D4156
         Me.radioCXSET10 = New System.Windows.Forms.RadioButton()
         Me.radioCXSET5 = New System.Windows.Forms.RadioButton()
         Me.radioCXSET2 = New System.Windows.Forms.RadioButton()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.textboxChargerStatus = New System.Windows.Forms.TextBox()
         Me.cmdQSView = New System.Windows.Forms.Button()
         Me.Logo = New System.Windows.Forms.PictureBox()
         Me.Label15 = New System.Windows.Forms.Label()
@@ -92,15 +92,15 @@ Partial Class D4156
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.textboxSubaddress6 = New System.Windows.Forms.TextBox()
-        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.textboxTemperature = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.TextBox10 = New System.Windows.Forms.TextBox()
-        Me.Label10 = New System.Windows.Forms.Label()
+        Me.textboxNTCStatus = New System.Windows.Forms.TextBox()
+        Me.labelBeta = New System.Windows.Forms.Label()
         Me.comClearInterrupt = New System.Windows.Forms.Button()
         Me.InterruptFlag = New System.Windows.Forms.Label()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.checkboxNTCSTAT = New System.Windows.Forms.CheckBox()
+        Me.textboxPreviousChargerStatus = New System.Windows.Forms.TextBox()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
         Me.groupOTGON = New System.Windows.Forms.GroupBox()
@@ -134,10 +134,10 @@ Partial Class D4156
         Me.radioWALLInput = New System.Windows.Forms.RadioButton()
         Me.radioUSBInput = New System.Windows.Forms.RadioButton()
         Me.buttonManageBeta = New System.Windows.Forms.Button()
-        Me.TextBox2 = New System.Windows.Forms.TextBox()
-        Me.TextBox3 = New System.Windows.Forms.TextBox()
-        Me.TextBox4 = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.textboxRclprog1 = New System.Windows.Forms.TextBox()
+        Me.textboxRclprog2 = New System.Windows.Forms.TextBox()
+        Me.textboxRprog = New System.Windows.Forms.TextBox()
+        Me.buttonManageResistors = New System.Windows.Forms.Button()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.Label17 = New System.Windows.Forms.Label()
@@ -632,7 +632,7 @@ Partial Class D4156
         '
         'groupICHARGE
         '
-        Me.groupICHARGE.Controls.Add(Me.Label13)
+        Me.groupICHARGE.Controls.Add(Me.labelIchargeFullScale)
         Me.groupICHARGE.Controls.Add(Me.radioIcharge100)
         Me.groupICHARGE.Controls.Add(Me.radioIcharge3750)
         Me.groupICHARGE.Controls.Add(Me.radioIcharge9375)
@@ -659,17 +659,17 @@ Partial Class D4156
         Me.groupICHARGE.TabStop = False
         Me.groupICHARGE.Text = "Icharge %"
         '
-        'Label13
+        'labelIchargeFullScale
         '
-        Me.Label13.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label13.Location = New System.Drawing.Point(4, 29)
-        Me.Label13.Margin = New System.Windows.Forms.Padding(0)
-        Me.Label13.MaximumSize = New System.Drawing.Size(110, 50)
-        Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(110, 19)
-        Me.Label13.TabIndex = 16
-        Me.Label13.Text = "Label13"
-        Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.labelIchargeFullScale.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.labelIchargeFullScale.Location = New System.Drawing.Point(4, 29)
+        Me.labelIchargeFullScale.Margin = New System.Windows.Forms.Padding(0)
+        Me.labelIchargeFullScale.MaximumSize = New System.Drawing.Size(110, 50)
+        Me.labelIchargeFullScale.Name = "labelIchargeFullScale"
+        Me.labelIchargeFullScale.Size = New System.Drawing.Size(110, 19)
+        Me.labelIchargeFullScale.TabIndex = 16
+        Me.labelIchargeFullScale.Text = "labelIchargeFullScale"
+        Me.labelIchargeFullScale.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'radioIcharge100
         '
@@ -991,18 +991,18 @@ Partial Class D4156
         Me.radioCXSET2.Text = "2%"
         Me.radioCXSET2.UseVisualStyleBackColor = True
         '
-        'TextBox1
+        'textboxChargerStatus
         '
-        Me.TextBox1.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox1.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox1.Location = New System.Drawing.Point(906, 145)
-        Me.TextBox1.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(350, 22)
-        Me.TextBox1.TabIndex = 0
-        Me.TextBox1.TabStop = False
-        Me.TextBox1.Text = "Charger Off"
+        Me.textboxChargerStatus.BackColor = System.Drawing.Color.LightGray
+        Me.textboxChargerStatus.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textboxChargerStatus.Location = New System.Drawing.Point(906, 145)
+        Me.textboxChargerStatus.Margin = New System.Windows.Forms.Padding(4)
+        Me.textboxChargerStatus.Name = "textboxChargerStatus"
+        Me.textboxChargerStatus.ReadOnly = True
+        Me.textboxChargerStatus.Size = New System.Drawing.Size(350, 22)
+        Me.textboxChargerStatus.TabIndex = 0
+        Me.textboxChargerStatus.TabStop = False
+        Me.textboxChargerStatus.Text = "Charger Off"
         '
         'cmdQSView
         '
@@ -1228,20 +1228,20 @@ Partial Class D4156
         Me.textboxSubaddress6.Text = SubAddress0
         Me.textboxSubaddress6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'TextBox9
+        'textboxTemperature
         '
-        Me.TextBox9.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox9.Font = New System.Drawing.Font("Arial", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox9.Location = New System.Drawing.Point(574, 282)
-        Me.TextBox9.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox9.MaxLength = 3
-        Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.ReadOnly = True
-        Me.TextBox9.Size = New System.Drawing.Size(58, 27)
-        Me.TextBox9.TabIndex = 0
-        Me.TextBox9.TabStop = False
-        Me.TextBox9.Text = "25.0"
-        Me.TextBox9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.textboxTemperature.BackColor = System.Drawing.Color.LightGray
+        Me.textboxTemperature.Font = New System.Drawing.Font("Arial", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textboxTemperature.Location = New System.Drawing.Point(574, 282)
+        Me.textboxTemperature.Margin = New System.Windows.Forms.Padding(4)
+        Me.textboxTemperature.MaxLength = 3
+        Me.textboxTemperature.Name = "textboxTemperature"
+        Me.textboxTemperature.ReadOnly = True
+        Me.textboxTemperature.Size = New System.Drawing.Size(58, 27)
+        Me.textboxTemperature.TabIndex = 0
+        Me.textboxTemperature.TabStop = False
+        Me.textboxTemperature.Text = "25.0"
+        Me.textboxTemperature.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label8
         '
@@ -1265,29 +1265,29 @@ Partial Class D4156
         Me.Label9.TabIndex = 101
         Me.Label9.Text = "NTC Status"
         '
-        'TextBox10
+        'textboxNTCStatus
         '
-        Me.TextBox10.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox10.Font = New System.Drawing.Font("Arial", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox10.Location = New System.Drawing.Point(574, 348)
-        Me.TextBox10.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.ReadOnly = True
-        Me.TextBox10.Size = New System.Drawing.Size(250, 27)
-        Me.TextBox10.TabIndex = 100
-        Me.TextBox10.TabStop = False
-        Me.TextBox10.Text = "NTC is Normal"
+        Me.textboxNTCStatus.BackColor = System.Drawing.Color.LightGray
+        Me.textboxNTCStatus.Font = New System.Drawing.Font("Arial", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textboxNTCStatus.Location = New System.Drawing.Point(574, 348)
+        Me.textboxNTCStatus.Margin = New System.Windows.Forms.Padding(4)
+        Me.textboxNTCStatus.Name = "textboxNTCStatus"
+        Me.textboxNTCStatus.ReadOnly = True
+        Me.textboxNTCStatus.Size = New System.Drawing.Size(250, 27)
+        Me.textboxNTCStatus.TabIndex = 100
+        Me.textboxNTCStatus.TabStop = False
+        Me.textboxNTCStatus.Text = "NTC is Normal"
         '
-        'Label10
+        'labelBeta
         '
-        Me.Label10.AutoSize = True
-        Me.Label10.Font = New System.Drawing.Font("Arial", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.Location = New System.Drawing.Point(632, 288)
-        Me.Label10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
-        Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(28, 19)
-        Me.Label10.TabIndex = 102
-        Me.Label10.Text = "°C"
+        Me.labelBeta.AutoSize = True
+        Me.labelBeta.Font = New System.Drawing.Font("Arial", 10.2!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.labelBeta.Location = New System.Drawing.Point(632, 288)
+        Me.labelBeta.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.labelBeta.Name = "labelBeta"
+        Me.labelBeta.Size = New System.Drawing.Size(28, 19)
+        Me.labelBeta.TabIndex = 102
+        Me.labelBeta.Text = "°C"
         '
         'comClearInterrupt
         '
@@ -1320,31 +1320,31 @@ Partial Class D4156
         Me.InterruptFlag.Text = "No Interrupt Pending"
         Me.InterruptFlag.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'CheckBox1
+        'checkboxNTCSTAT
         '
-        Me.CheckBox1.Appearance = System.Windows.Forms.Appearance.Button
-        Me.CheckBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.CheckBox1.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox1.Location = New System.Drawing.Point(906, 385)
-        Me.CheckBox1.Margin = New System.Windows.Forms.Padding(4)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(350, 30)
-        Me.CheckBox1.TabIndex = 107
-        Me.CheckBox1.Text = "NTC Temperature Below 60°C"
-        Me.CheckBox1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CheckBox1.UseVisualStyleBackColor = False
+        Me.checkboxNTCSTAT.Appearance = System.Windows.Forms.Appearance.Button
+        Me.checkboxNTCSTAT.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.checkboxNTCSTAT.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.checkboxNTCSTAT.Location = New System.Drawing.Point(906, 385)
+        Me.checkboxNTCSTAT.Margin = New System.Windows.Forms.Padding(4)
+        Me.checkboxNTCSTAT.Name = "checkboxNTCSTAT"
+        Me.checkboxNTCSTAT.Size = New System.Drawing.Size(350, 30)
+        Me.checkboxNTCSTAT.TabIndex = 107
+        Me.checkboxNTCSTAT.Text = "NTC Temperature Below 60°C"
+        Me.checkboxNTCSTAT.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.checkboxNTCSTAT.UseVisualStyleBackColor = False
         '
-        'TextBox11
+        'textboxPreviousChargerStatus
         '
-        Me.TextBox11.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox11.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox11.Location = New System.Drawing.Point(906, 195)
-        Me.TextBox11.Margin = New System.Windows.Forms.Padding(4)
-        Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.ReadOnly = True
-        Me.TextBox11.Size = New System.Drawing.Size(350, 22)
-        Me.TextBox11.TabIndex = 108
-        Me.TextBox11.Text = "Charger Off"
+        Me.textboxPreviousChargerStatus.BackColor = System.Drawing.Color.LightGray
+        Me.textboxPreviousChargerStatus.Font = New System.Drawing.Font("Arial", 7.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.textboxPreviousChargerStatus.Location = New System.Drawing.Point(906, 195)
+        Me.textboxPreviousChargerStatus.Margin = New System.Windows.Forms.Padding(4)
+        Me.textboxPreviousChargerStatus.Name = "textboxPreviousChargerStatus"
+        Me.textboxPreviousChargerStatus.ReadOnly = True
+        Me.textboxPreviousChargerStatus.Size = New System.Drawing.Size(350, 22)
+        Me.textboxPreviousChargerStatus.TabIndex = 108
+        Me.textboxPreviousChargerStatus.Text = "Charger Off"
         '
         'Label11
         '
@@ -1756,49 +1756,49 @@ Partial Class D4156
         Me.buttonManageBeta.Text = "Change ß"
         Me.buttonManageBeta.UseVisualStyleBackColor = True
         '
-        'TextBox2
+        'textboxRclprog1
         '
-        Me.TextBox2.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox2.Location = New System.Drawing.Point(106, 190)
-        Me.TextBox2.Margin = New System.Windows.Forms.Padding(2)
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.ReadOnly = True
-        Me.TextBox2.Size = New System.Drawing.Size(55, 27)
-        Me.TextBox2.TabIndex = 112
-        Me.TextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.textboxRclprog1.BackColor = System.Drawing.Color.LightGray
+        Me.textboxRclprog1.Location = New System.Drawing.Point(106, 190)
+        Me.textboxRclprog1.Margin = New System.Windows.Forms.Padding(2)
+        Me.textboxRclprog1.Name = "textboxRclprog1"
+        Me.textboxRclprog1.ReadOnly = True
+        Me.textboxRclprog1.Size = New System.Drawing.Size(55, 27)
+        Me.textboxRclprog1.TabIndex = 112
+        Me.textboxRclprog1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'TextBox3
+        'textboxRclprog2
         '
-        Me.TextBox3.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox3.Location = New System.Drawing.Point(226, 190)
-        Me.TextBox3.Margin = New System.Windows.Forms.Padding(2)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.ReadOnly = True
-        Me.TextBox3.Size = New System.Drawing.Size(55, 27)
-        Me.TextBox3.TabIndex = 113
-        Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.textboxRclprog2.BackColor = System.Drawing.Color.LightGray
+        Me.textboxRclprog2.Location = New System.Drawing.Point(226, 190)
+        Me.textboxRclprog2.Margin = New System.Windows.Forms.Padding(2)
+        Me.textboxRclprog2.Name = "textboxRclprog2"
+        Me.textboxRclprog2.ReadOnly = True
+        Me.textboxRclprog2.Size = New System.Drawing.Size(55, 27)
+        Me.textboxRclprog2.TabIndex = 113
+        Me.textboxRclprog2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'TextBox4
+        'textboxRprog
         '
-        Me.TextBox4.BackColor = System.Drawing.Color.LightGray
-        Me.TextBox4.Location = New System.Drawing.Point(346, 190)
-        Me.TextBox4.Margin = New System.Windows.Forms.Padding(2)
-        Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.ReadOnly = True
-        Me.TextBox4.Size = New System.Drawing.Size(55, 27)
-        Me.TextBox4.TabIndex = 114
-        Me.TextBox4.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.textboxRprog.BackColor = System.Drawing.Color.LightGray
+        Me.textboxRprog.Location = New System.Drawing.Point(346, 190)
+        Me.textboxRprog.Margin = New System.Windows.Forms.Padding(2)
+        Me.textboxRprog.Name = "textboxRprog"
+        Me.textboxRprog.ReadOnly = True
+        Me.textboxRprog.Size = New System.Drawing.Size(55, 27)
+        Me.textboxRprog.TabIndex = 114
+        Me.textboxRprog.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Button1
+        'buttonManageResistors
         '
-        Me.Button1.AutoSize = True
-        Me.Button1.Location = New System.Drawing.Point(455, 188)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(2)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(179, 32)
-        Me.Button1.TabIndex = 115
-        Me.Button1.Text = "Change Resistors"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.buttonManageResistors.AutoSize = True
+        Me.buttonManageResistors.Location = New System.Drawing.Point(455, 188)
+        Me.buttonManageResistors.Margin = New System.Windows.Forms.Padding(2)
+        Me.buttonManageResistors.Name = "buttonManageResistors"
+        Me.buttonManageResistors.Size = New System.Drawing.Size(179, 32)
+        Me.buttonManageResistors.TabIndex = 115
+        Me.buttonManageResistors.Text = "Change Resistors"
+        Me.buttonManageResistors.UseVisualStyleBackColor = True
         '
         'Label14
         '
@@ -1873,10 +1873,10 @@ Partial Class D4156
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Label14)
-        Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.TextBox4)
-        Me.Controls.Add(Me.TextBox3)
-        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.buttonManageResistors)
+        Me.Controls.Add(Me.textboxRprog)
+        Me.Controls.Add(Me.textboxRclprog2)
+        Me.Controls.Add(Me.textboxRclprog1)
         Me.Controls.Add(Me.buttonManageBeta)
         Me.Controls.Add(Me.groupInputPriority)
         Me.Controls.Add(Me.groupTIMER)
@@ -1885,9 +1885,9 @@ Partial Class D4156
         Me.Controls.Add(Me.groupOTGON)
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Label11)
-        Me.Controls.Add(Me.TextBox11)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.CheckBox1)
+        Me.Controls.Add(Me.textboxPreviousChargerStatus)
+        Me.Controls.Add(Me.textboxChargerStatus)
+        Me.Controls.Add(Me.checkboxNTCSTAT)
         Me.Controls.Add(Me.comClearInterrupt)
         Me.Controls.Add(Me.InterruptFlag)
         Me.Controls.Add(Me.checkboxUSERFORCEOTG)
@@ -1896,7 +1896,7 @@ Partial Class D4156
         Me.Controls.Add(Me.checkboxUNMASKATILIM)
         Me.Controls.Add(Me.checkboxOTGFAULT)
         Me.Controls.Add(Me.checkboxUNMASKOTG)
-        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.labelBeta)
         Me.Controls.Add(Me.checkboxOVPACTIVE)
         Me.Controls.Add(Me.checkboxUNMASKEXTPOWER)
         Me.Controls.Add(Me.Label9)
@@ -1904,11 +1904,11 @@ Partial Class D4156
         Me.Controls.Add(Me.checkboxINPUTUVCLACTIVE)
         Me.Controls.Add(Me.checkboxUNMASKCHARGER)
         Me.Controls.Add(Me.checkboxATILIM)
-        Me.Controls.Add(Me.TextBox10)
+        Me.Controls.Add(Me.textboxNTCStatus)
         Me.Controls.Add(Me.checkboxWALLSENSGD)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.checkboxUSBSENSGD)
-        Me.Controls.Add(Me.TextBox9)
+        Me.Controls.Add(Me.textboxTemperature)
         Me.Controls.Add(Me.checkboxEXTPWRGD)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.textboxSubaddress6)

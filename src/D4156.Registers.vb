@@ -346,25 +346,25 @@ Partial Public Class D4156
         End If
 
         If (hexdata And &H6) = &H6 Then
-            TextBox10.Text = "Overtemperature"
-            CheckBox1.Checked = True
-            CheckBox1.BackColor = System.Drawing.Color.Red
-            CheckBox1.Text = "NTC Temperature Over 60°C"
+            textboxNTCStatus.Text = "Overtemperature"
+            checkboxNTCSTAT.Checked = True
+            checkboxNTCSTAT.BackColor = System.Drawing.Color.Red
+            checkboxNTCSTAT.Text = "NTC Temperature Over 60°C"
         ElseIf (hexdata And &H2) = &H2 Then
-            TextBox10.Text = "NTC too cold to charge"
-            CheckBox1.Checked = False
-            CheckBox1.BackColor = System.Drawing.Color.Yellow
-            CheckBox1.Text = "NTC Temperature Below 0°C"
+            textboxNTCStatus.Text = "NTC too cold to charge"
+            checkboxNTCSTAT.Checked = False
+            checkboxNTCSTAT.BackColor = System.Drawing.Color.Yellow
+            checkboxNTCSTAT.Text = "NTC Temperature Below 0°C"
         ElseIf (hexdata And &H4) = &H4 Then
-            TextBox10.Text = "NTC too hot to charge"
-            CheckBox1.Checked = False
-            CheckBox1.BackColor = System.Drawing.Color.Yellow
-            CheckBox1.Text = "NTC Temperature Above 40°C"
+            textboxNTCStatus.Text = "NTC too hot to charge"
+            checkboxNTCSTAT.Checked = False
+            checkboxNTCSTAT.BackColor = System.Drawing.Color.Yellow
+            checkboxNTCSTAT.Text = "NTC Temperature Above 40°C"
         Else
-            TextBox10.Text = "NTC is Normal"
-            CheckBox1.Checked = False
-            CheckBox1.BackColor = System.Drawing.Color.Green
-            CheckBox1.Text = "NTC Temperature Between 0°C and 40°C"
+            textboxNTCStatus.Text = "NTC is Normal"
+            checkboxNTCSTAT.Checked = False
+            checkboxNTCSTAT.BackColor = System.Drawing.Color.Green
+            checkboxNTCSTAT.Text = "NTC Temperature Between 0°C and 40°C"
         End If
 
         ' We now have bits 7:5 left which can only be data bits
@@ -377,39 +377,39 @@ Partial Public Class D4156
         End If
 
         If PreviousChargerStatus = 0 Then
-            TextBox11.Text = "Charger Off"
+            textboxPreviousChargerStatus.Text = "Charger Off"
         ElseIf PreviousChargerStatus = 1 Then
-            TextBox11.Text = "Low Battery voltage -- trickle charging"
+            textboxPreviousChargerStatus.Text = "Low Battery voltage -- trickle charging"
         ElseIf PreviousChargerStatus = 2 Then
-            TextBox11.Text = "Charging battery at Constant Current"
+            textboxPreviousChargerStatus.Text = "Charging battery at Constant Current"
         ElseIf PreviousChargerStatus = 3 Then
-            TextBox11.Text = "Charging battery at Constant Voltage, I(BAT) > C/x"
+            textboxPreviousChargerStatus.Text = "Charging battery at Constant Voltage, I(BAT) > C/x"
         ElseIf PreviousChargerStatus = 4 Then
-            TextBox11.Text = "Charging battery at Constant Voltage, I(BAT) < C/x"
+            textboxPreviousChargerStatus.Text = "Charging battery at Constant Voltage, I(BAT) < C/x"
         ElseIf PreviousChargerStatus = 5 Then
-            TextBox11.Text = "NTC Too Hot To Charge"
+            textboxPreviousChargerStatus.Text = "NTC Too Hot To Charge"
         ElseIf PreviousChargerStatus = 6 Then
-            TextBox11.Text = "NTC Too Cold To Charge"
+            textboxPreviousChargerStatus.Text = "NTC Too Cold To Charge"
         ElseIf PreviousChargerStatus = 7 Then
-            TextBox11.Text = "NTC Critically Hot"
+            textboxPreviousChargerStatus.Text = "NTC Critically Hot"
         End If
 
         If hexdata = 0 Then
-            TextBox1.Text = "Charger Off"
+            textboxChargerStatus.Text = "Charger Off"
         ElseIf hexdata = 1 Then
-            TextBox1.Text = "Low Battery voltage -- trickle charging"
+            textboxChargerStatus.Text = "Low Battery voltage -- trickle charging"
         ElseIf hexdata = 2 Then
-            TextBox1.Text = "Charging battery at Constant Current"
+            textboxChargerStatus.Text = "Charging battery at Constant Current"
         ElseIf hexdata = 3 Then
-            TextBox1.Text = "Charging battery at Constant Voltage, I(BAT) > C/x"
+            textboxChargerStatus.Text = "Charging battery at Constant Voltage, I(BAT) > C/x"
         ElseIf hexdata = 4 Then
-            TextBox1.Text = "Charging battery at Constant Voltage, I(BAT) < C/x"
+            textboxChargerStatus.Text = "Charging battery at Constant Voltage, I(BAT) < C/x"
         ElseIf hexdata = 5 Then
-            TextBox1.Text = "NTC Too Hot To Charge"
+            textboxChargerStatus.Text = "NTC Too Hot To Charge"
         ElseIf hexdata = 6 Then
-            TextBox1.Text = "NTC Too Cold To Charge"
+            textboxChargerStatus.Text = "NTC Too Cold To Charge"
         ElseIf hexdata = 7 Then
-            TextBox1.Text = "NTC Critically Hot"
+            textboxChargerStatus.Text = "NTC Critically Hot"
         End If
 
         ' Subaddress 4
@@ -513,7 +513,7 @@ Partial Public Class D4156
 
         VTemp = beta / (Math.Log((Kspan * hexdata + Koffset) / (1 - Kspan * hexdata - Koffset)) + beta / T0)
         VTemp = Math.Round(VTemp - 273.15F, 1)
-        TextBox9.Text = VTemp.ToString
+        textboxTemperature.Text = VTemp.ToString
 
         ' Subaddress 6
         hexdata = Val("&H" & textboxSubaddress6.Text)

@@ -79,7 +79,7 @@ Partial Class D4156
     Friend WithEvents radioCXSET10 As System.Windows.Forms.RadioButton
     Friend WithEvents radioCXSET5 As System.Windows.Forms.RadioButton
     Friend WithEvents radioCXSET2 As System.Windows.Forms.RadioButton
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents textboxChargerStatus As System.Windows.Forms.TextBox
     Friend WithEvents textboxSubaddress0 As System.Windows.Forms.TextBox
     Friend WithEvents textboxSubaddress1 As System.Windows.Forms.TextBox
     Friend WithEvents textboxSubaddress2 As System.Windows.Forms.TextBox
@@ -94,13 +94,13 @@ Partial Class D4156
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents textboxSubaddress6 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents textboxTemperature As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents textboxNTCStatus As System.Windows.Forms.TextBox
+    Friend WithEvents labelBeta As System.Windows.Forms.Label
+    Friend WithEvents checkboxNTCSTAT As System.Windows.Forms.CheckBox
+    Friend WithEvents textboxPreviousChargerStatus As System.Windows.Forms.TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents groupOTGON As System.Windows.Forms.GroupBox
@@ -134,11 +134,11 @@ Partial Class D4156
     Friend WithEvents radioTimer4 As System.Windows.Forms.RadioButton
     Friend WithEvents radioTimer8 As System.Windows.Forms.RadioButton
     Friend WithEvents buttonManageBeta As System.Windows.Forms.Button
-    Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents labelIchargeFullScale As System.Windows.Forms.Label
+    Friend WithEvents textboxRclprog1 As System.Windows.Forms.TextBox
+    Friend WithEvents textboxRclprog2 As System.Windows.Forms.TextBox
+    Friend WithEvents textboxRprog As System.Windows.Forms.TextBox
+    Friend WithEvents buttonManageResistors As System.Windows.Forms.Button
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Label17 As System.Windows.Forms.Label

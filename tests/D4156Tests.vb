@@ -12,7 +12,7 @@ Public Class D4156Tests
         Assert.True(w.radioUCLPROG1.Checked)
         Assert.True(w.radioIcharge100.Checked)
         Assert.True(w.checkboxUNMASKCHARGER.Checked)
-        Assert.Equal("24.9", w.TextBox9.Text)
+        Assert.Equal("24.9", w.textboxTemperature.Text)
         Assert.Equal("Interrupt Pending", w.InterruptFlag.Text)
         Assert.True(w.Timer1.Enabled)
     End Sub
@@ -28,10 +28,10 @@ Public Class D4156Tests
         Poll()
 
         Assert.Equal("No Interrupt Pending", w.InterruptFlag.Text)
-        Assert.Equal("Charging battery at Constant Voltage, I(BAT) < C/x", w.TextBox1.Text)
-        Assert.Equal(w.TextBox1.Text, w.TextBox11.Text)
-        Assert.Equal("Overtemperature", w.TextBox10.Text)
-        Assert.Equal("46.2", w.TextBox9.Text)
+        Assert.Equal("Charging battery at Constant Voltage, I(BAT) < C/x", w.textboxChargerStatus.Text)
+        Assert.Equal(w.textboxChargerStatus.Text, w.textboxPreviousChargerStatus.Text)
+        Assert.Equal("Overtemperature", w.textboxNTCStatus.Text)
+        Assert.Equal("46.2", w.textboxTemperature.Text)
         Assert.Equal("External Power Not Available", w.checkboxEXTPWRGD.Text)
         Assert.Equal("OTG Boost Regulator Fault Detected", w.checkboxOTGFAULT.Text)
         Assert.Equal("OTG Boost Regulator Enabled", w.checkboxENBOOST.Text)
@@ -78,8 +78,8 @@ Public Class D4156Tests
         SetBoard("12", 3, "80")
         Poll()
         ' While an interrupt is pending the previous status keeps the one from before it.
-        Assert.Equal("Charging battery at Constant Voltage, I(BAT) < C/x", w.TextBox1.Text)
-        Assert.Equal("Charging battery at Constant Current", w.TextBox11.Text)
+        Assert.Equal("Charging battery at Constant Voltage, I(BAT) < C/x", w.textboxChargerStatus.Text)
+        Assert.Equal("Charging battery at Constant Current", w.textboxPreviousChargerStatus.Text)
 
         UserClick(w.comClearInterrupt)
 
@@ -89,8 +89,8 @@ Public Class D4156Tests
         SetBoard("C0", 0, "F7")
         SetBoard("12", 3, "20")
         Poll()
-        Assert.Equal("Low Battery voltage -- trickle charging", w.TextBox1.Text)
-        Assert.Equal("Charging battery at Constant Voltage, I(BAT) < C/x", w.TextBox11.Text)
+        Assert.Equal("Low Battery voltage -- trickle charging", w.textboxChargerStatus.Text)
+        Assert.Equal("Charging battery at Constant Voltage, I(BAT) < C/x", w.textboxPreviousChargerStatus.Text)
     End Sub
 
     <Fact>
@@ -126,7 +126,7 @@ Public Class D4156Tests
 
         Assert.NotSame(w, again)
         Assert.Equal(4250, again.beta)
-        Assert.Equal("°C (ß = 4250)", again.Label10.Text)
+        Assert.Equal("°C (ß = 4250)", again.labelBeta.Text)
         Assert.Equal("1500mA", again.radioU3000mA.Text)
     End Sub
 

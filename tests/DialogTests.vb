@@ -8,7 +8,7 @@ Public Class DialogTests
         Dim w = Start()
         SetBoard("12", 5, "40")
         Poll()
-        Assert.Equal("46.2", w.TextBox9.Text)
+        Assert.Equal("46.2", w.textboxTemperature.Text)
         Dim shown As String = Nothing
         Answer(Sub(f)
                    Dim dialog = DirectCast(f, ManageBeta)
@@ -21,9 +21,9 @@ Public Class DialogTests
 
         Assert.Equal("3590", shown)
         Assert.Equal(4250, w.beta)
-        Assert.Equal("°C (ß = 4250)", w.Label10.Text)
+        Assert.Equal("°C (ß = 4250)", w.labelBeta.Text)
         Poll()
-        Assert.Equal("42.7", w.TextBox9.Text)
+        Assert.Equal("42.7", w.textboxTemperature.Text)
     End Sub
 
     <Fact>
@@ -55,15 +55,15 @@ Public Class DialogTests
                    UserClick(dialog.buttonOK)
                End Sub)
 
-        UserClick(w.Button1)
+        UserClick(w.buttonManageResistors)
 
         Assert.Equal({"1.21", "1.21", "0.499"}, shown)
         Assert.Equal(2.42F, w.Rclprog2)
         Assert.Equal("1500mA", w.radioU3000mA.Text)
         Assert.Equal("1500mA", w.radioW3000mA.Text)
         Assert.Equal("1000mA", w.radioUCLPROG1.Text)
-        Assert.Equal("100% = 2A", w.Label13.Text)
-        Assert.Equal("0.6", w.TextBox4.Text)
+        Assert.Equal("100% = 2A", w.labelIchargeFullScale.Text)
+        Assert.Equal("0.6", w.textboxRprog.Text)
     End Sub
 
     <Fact>
@@ -82,7 +82,7 @@ Public Class DialogTests
         UserClick(dialog.buttonOK)
         Assert.True(dialog.IsDisposed)
         Assert.Equal({1.21F, 1.21F, 0.499F}, {w.Rclprog1, w.Rclprog2, w.Rprog})
-        Assert.Equal("1.21", w.TextBox2.Text)
+        Assert.Equal("1.21", w.textboxRclprog1.Text)
     End Sub
 
     ''' <summary>Clicks, closes the message that the click shows, and returns it.</summary>
