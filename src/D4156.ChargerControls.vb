@@ -17,7 +17,7 @@ Partial Public Class D4156
             byteTemp = Val("&H" + textboxSubaddress2.Text)
             ' Code 0xF is all ones, so the OR alone sets it whatever the upper bits held. For
             ' example, 0x35 becomes 0xF5.
-            byteTemp = byteTemp Or &HF0
+            byteTemp = byteTemp Or ICHARGEMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress2.Text = "0" + Hex$(byteTemp)
@@ -40,7 +40,7 @@ Partial Public Class D4156
             ' The upper nibble is cleared first because these codes differ in several bits. For
             ' example, 0xF5 becomes 0x05 and then 0xE5.
             byteTemp = byteTemp And &HF
-            byteTemp = byteTemp Or &HE0
+            byteTemp = byteTemp Or ICHARGE9375Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress2.Text = "0" + Hex$(byteTemp)
@@ -57,7 +57,7 @@ Partial Public Class D4156
         If radioIcharge8750.Checked Then
             byteTemp = Val("&H" + textboxSubaddress2.Text)
             byteTemp = byteTemp And &HF
-            byteTemp = byteTemp Or &HD0
+            byteTemp = byteTemp Or ICHARGE8750Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress2.Text = "0" + Hex$(byteTemp)
@@ -74,7 +74,7 @@ Partial Public Class D4156
         If radioIcharge8125.Checked Then
             byteTemp = Val("&H" + textboxSubaddress2.Text)
             byteTemp = byteTemp And &HF
-            byteTemp = byteTemp Or &HC0
+            byteTemp = byteTemp Or ICHARGE8125Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress2.Text = "0" + Hex$(byteTemp)
@@ -91,7 +91,7 @@ Partial Public Class D4156
         If radioIcharge7500.Checked Then
             byteTemp = Val("&H" + textboxSubaddress2.Text)
             byteTemp = byteTemp And &HF
-            byteTemp = byteTemp Or &HB0
+            byteTemp = byteTemp Or ICHARGE7500Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress2.Text = "0" + Hex$(byteTemp)
@@ -108,7 +108,7 @@ Partial Public Class D4156
         If radioIcharge6875.Checked Then
             byteTemp = Val("&H" + textboxSubaddress2.Text)
             byteTemp = byteTemp And &HF
-            byteTemp = byteTemp Or &HA0
+            byteTemp = byteTemp Or ICHARGE6875Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress2.Text = "0" + Hex$(byteTemp)
@@ -135,7 +135,7 @@ Partial Public Class D4156
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             ' And &HF keeps bits 3..0, which hold the Vfloat and CXSET fields.
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H90   'Set bits 7,4 for 6250mA
+            CurrentRegister = CurrentRegister Or ICHARGE6250Mask   'Set bits 7,4 for 6250mA
         End If
         ' Hex gives no leading zero, so values below &H10 get a "0" in front and the textbox
         ' always holds two digits. For example, &H0C becomes "0C", not "C".
@@ -157,7 +157,7 @@ Partial Public Class D4156
         If radioIcharge5625.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H80   'Set bit 7 for 5625mA
+            CurrentRegister = CurrentRegister Or ICHARGE5625Mask   'Set bit 7 for 5625mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -175,7 +175,7 @@ Partial Public Class D4156
         If radioIcharge5000.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H70   'Set bits 6,5,4 for 5000mA
+            CurrentRegister = CurrentRegister Or ICHARGE5000Mask   'Set bits 6,5,4 for 5000mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -196,7 +196,7 @@ Partial Public Class D4156
         If radioIcharge4375.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H60   'Set bits 6,5 for 4375mA
+            CurrentRegister = CurrentRegister Or ICHARGE4375Mask   'Set bits 6,5 for 4375mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -214,7 +214,7 @@ Partial Public Class D4156
         If radioIcharge3750.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H50   'Set bits 6,4 for 3750mA
+            CurrentRegister = CurrentRegister Or ICHARGE3750Mask   'Set bits 6,4 for 3750mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -232,7 +232,7 @@ Partial Public Class D4156
         If radioIcharge3125.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H40   'Set bit 6 for 3125mA
+            CurrentRegister = CurrentRegister Or ICHARGE3125Mask   'Set bit 6 for 3125mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -250,7 +250,7 @@ Partial Public Class D4156
         If radioIcharge2500.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H30   'Set bits 5,4 for 2500mA
+            CurrentRegister = CurrentRegister Or ICHARGE2500Mask   'Set bits 5,4 for 2500mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -268,7 +268,7 @@ Partial Public Class D4156
         If radioIcharge1875.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H20   'Set bit 5 for 1875mA
+            CurrentRegister = CurrentRegister Or ICHARGE1875Mask   'Set bit 5 for 1875mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -286,7 +286,7 @@ Partial Public Class D4156
         If radioIcharge1250.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF    'clear bits 7,6,5,4
-            CurrentRegister = CurrentRegister Or &H10   'Set bit 4 for 1250mA
+            CurrentRegister = CurrentRegister Or ICHARGE1250Mask   'Set bit 4 for 1250mA
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -326,7 +326,7 @@ Partial Public Class D4156
 
         If radioVFLOAT420.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
-            CurrentRegister = CurrentRegister Or &HC     ' do not clear bits
+            CurrentRegister = CurrentRegister Or VfloatMask     ' do not clear bits
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -345,7 +345,7 @@ Partial Public Class D4156
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             ' &HF3 keeps the charge current bits 7..4 and the CXSET bits 1,0.
             CurrentRegister = CurrentRegister And &HF3    ' Clear bits 3 and 2
-            CurrentRegister = CurrentRegister Or &H8     ' set bit 3
+            CurrentRegister = CurrentRegister Or Vfloat415Mask     ' set bit 3
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -362,7 +362,7 @@ Partial Public Class D4156
         If radioVFLOAT410.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HF3    ' Clear bits 3 and 2
-            CurrentRegister = CurrentRegister Or &H4     ' set bit 2
+            CurrentRegister = CurrentRegister Or Vfloat410Mask     ' set bit 2
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -400,7 +400,7 @@ Partial Public Class D4156
         If radioCXSET20.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HFC    'clear bits 1,0
-            CurrentRegister = CurrentRegister Or &H1
+            CurrentRegister = CurrentRegister Or CoverX20Mask
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -434,7 +434,7 @@ Partial Public Class D4156
         If radioCXSET5.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             ' Both field bits end up set, so no clear is needed before the OR.
-            CurrentRegister = CurrentRegister Or &H3    'Set bits 1,0
+            CurrentRegister = CurrentRegister Or CoverXMask    'Set bits 1,0
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -452,7 +452,7 @@ Partial Public Class D4156
         If radioCXSET2.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress2.Text)   'get register 2 from the textbox
             CurrentRegister = CurrentRegister And &HFC    'clear bits 1,0
-            CurrentRegister = CurrentRegister Or &H2      ' set bit 1
+            CurrentRegister = CurrentRegister Or CoverX02Mask      ' set bit 1
         End If
         If CurrentRegister < &H10 Then
             textboxSubaddress2.Text = "0" & Hex(CurrentRegister)
@@ -473,7 +473,7 @@ Partial Public Class D4156
 
         If checkboxUSERFORCEOTG.Checked = True Then
             CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
-            CurrentRegister = CurrentRegister Or &H2
+            CurrentRegister = CurrentRegister Or ForceOTGBoostMask
         Else
             CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
             CurrentRegister = CurrentRegister And &HFD    'clear bit 1
@@ -499,7 +499,7 @@ Partial Public Class D4156
         ' from the textbox value.
         CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
         If checkboxUNMASKCHARGER.Checked = True Then
-            CurrentRegister = CurrentRegister Or &H80
+            CurrentRegister = CurrentRegister Or ChargerInterruptMask
         Else
             CurrentRegister = CurrentRegister And &H7F    'clear bit 7
         End If
@@ -517,7 +517,7 @@ Partial Public Class D4156
 
         CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
         If checkboxUNMASKFAULTS.Checked = True Then
-            CurrentRegister = CurrentRegister Or &H40
+            CurrentRegister = CurrentRegister Or FaultsInterruptMask
         Else
             CurrentRegister = CurrentRegister And &HBF    'clear bit 6
         End If
@@ -535,7 +535,7 @@ Partial Public Class D4156
 
         CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
         If checkboxUNMASKEXTPOWER.Checked = True Then
-            CurrentRegister = CurrentRegister Or &H20
+            CurrentRegister = CurrentRegister Or ExtpowerInterruptMask
         Else
             CurrentRegister = CurrentRegister And &HDF    'clear bit 5
         End If
@@ -553,7 +553,7 @@ Partial Public Class D4156
 
         CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
         If checkboxUNMASKOTG.Checked = True Then
-            CurrentRegister = CurrentRegister Or &H10
+            CurrentRegister = CurrentRegister Or OTGInterruptMask
         Else
             CurrentRegister = CurrentRegister And &HEF    'clear bit 4
         End If
@@ -571,7 +571,7 @@ Partial Public Class D4156
 
         CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
         If checkboxUNMASKATILIM.Checked = True Then
-            CurrentRegister = CurrentRegister Or &H8
+            CurrentRegister = CurrentRegister Or AtILIMInterruptMask
         Else
             CurrentRegister = CurrentRegister And &HF7    'clear bit 3
         End If
@@ -589,7 +589,7 @@ Partial Public Class D4156
 
         CurrentRegister = Val("&H" & textboxSubaddress6.Text)   'get register 6 from the textbox
         If checkboxUNMASKINPUTUVCL.Checked = True Then
-            CurrentRegister = CurrentRegister Or &H4
+            CurrentRegister = CurrentRegister Or InputUVCLInterruptMask
         Else
             CurrentRegister = CurrentRegister And &HFB    'clear bit 2
         End If
@@ -606,7 +606,7 @@ Partial Public Class D4156
         'Clear interrupts on the OBDEREN4156 by writing the interrupt mask register
         DC590B.FTDIsend("sS12S06S" & textboxSubaddress6.Text & "p")  ' write value from the interrupt mask register
         'Clear the Charger Status bit history
-        PreviousChargerStatus = (Val("&H" & textboxSubaddress3.Text) And &HE0) >> 5 'Get the current charger bits
+        PreviousChargerStatus = (Val("&H" & textboxSubaddress3.Text) And ChargerStatusMask) >> 5 'Get the current charger bits
 
     End Sub
     Private Sub cmdQSView_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdQSView.Click
@@ -633,42 +633,42 @@ Partial Public Class D4156
     ''' </summary>
     Public Sub updatecurrentlabels()
         labelBeta.Text = "°C (ß = " & beta.ToString & ")"
-        radioUCLPROG1.Text = (Math.Round((1000 * (1.21F / Rclprog1)), 0)).ToString & "mA"
-        radioU3000mA.Text = (Math.Round((3000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU2750mA.Text = (Math.Round((2750 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU2500mA.Text = (Math.Round((2500 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU2250mA.Text = (Math.Round((2250 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU2000mA.Text = (Math.Round((2000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU1750mA.Text = (Math.Round((1750 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU1500mA.Text = (Math.Round((1500 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU1250mA.Text = (Math.Round((1250 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU1000mA.Text = (Math.Round((1000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU900mA.Text = (Math.Round((900 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU800mA.Text = (Math.Round((800 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU700mA.Text = (Math.Round((700 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU600mA.Text = (Math.Round((600 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU500mA.Text = (Math.Round((500 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioU100mA.Text = (Math.Round((100 * (1.21F / Rclprog2)), 0)).ToString & "mA"
+        radioUCLPROG1.Text = (Math.Round((1000 * (Rclprog1def / Rclprog1)), 0)).ToString & "mA"
+        radioU3000mA.Text = (Math.Round((3000 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU2750mA.Text = (Math.Round((2750 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU2500mA.Text = (Math.Round((2500 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU2250mA.Text = (Math.Round((2250 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU2000mA.Text = (Math.Round((2000 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU1750mA.Text = (Math.Round((1750 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU1500mA.Text = (Math.Round((1500 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU1250mA.Text = (Math.Round((1250 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU1000mA.Text = (Math.Round((1000 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU900mA.Text = (Math.Round((900 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU800mA.Text = (Math.Round((800 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU700mA.Text = (Math.Round((700 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU600mA.Text = (Math.Round((600 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU500mA.Text = (Math.Round((500 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioU100mA.Text = (Math.Round((100 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
         ' The 25mA options start from 2.5 and round to one decimal, so with Rclprog2 = 1.21 this
         ' shows 2.5mA.
-        radioU25mA.Text = (Math.Round((2.5 * (1.21F / Rclprog2)), 1)).ToString & "mA"
-        radioWCLPROG1.Text = (Math.Round((1000 * (1.21F / Rclprog1)), 0)).ToString & "mA"
-        radioW3000mA.Text = (Math.Round((3000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW2750mA.Text = (Math.Round((2750 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW2500mA.Text = (Math.Round((2500 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW2250mA.Text = (Math.Round((2250 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW2000mA.Text = (Math.Round((2000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW1750mA.Text = (Math.Round((1750 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW1500mA.Text = (Math.Round((1500 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW1250mA.Text = (Math.Round((1250 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW1000mA.Text = (Math.Round((1000 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW900mA.Text = (Math.Round((900 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW800mA.Text = (Math.Round((800 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW700mA.Text = (Math.Round((700 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW600mA.Text = (Math.Round((600 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW500mA.Text = (Math.Round((500 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW100mA.Text = (Math.Round((100 * (1.21F / Rclprog2)), 0)).ToString & "mA"
-        radioW25mA.Text = (Math.Round((2.5 * (1.21F / Rclprog2)), 1)).ToString & "mA"
+        radioU25mA.Text = (Math.Round((2.5 * (Rclprog2def / Rclprog2)), 1)).ToString & "mA"
+        radioWCLPROG1.Text = (Math.Round((1000 * (Rclprog1def / Rclprog1)), 0)).ToString & "mA"
+        radioW3000mA.Text = (Math.Round((3000 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW2750mA.Text = (Math.Round((2750 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW2500mA.Text = (Math.Round((2500 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW2250mA.Text = (Math.Round((2250 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW2000mA.Text = (Math.Round((2000 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW1750mA.Text = (Math.Round((1750 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW1500mA.Text = (Math.Round((1500 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW1250mA.Text = (Math.Round((1250 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW1000mA.Text = (Math.Round((1000 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW900mA.Text = (Math.Round((900 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW800mA.Text = (Math.Round((800 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW700mA.Text = (Math.Round((700 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW600mA.Text = (Math.Round((600 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW500mA.Text = (Math.Round((500 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW100mA.Text = (Math.Round((100 * (Rclprog2def / Rclprog2)), 0)).ToString & "mA"
+        radioW25mA.Text = (Math.Round((2.5 * (Rclprog2def / Rclprog2)), 1)).ToString & "mA"
         ' For example, Rprog = 0.6 gives 1.2 / 0.6, which shows 2A.
         labelIchargeFullScale.Text = "100% = " & Math.Round(1.2 / Rprog, 2) & "A"
         ' These textboxes show the resistor values the labels above were computed from.

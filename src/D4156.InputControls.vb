@@ -11,7 +11,7 @@ Partial Public Class D4156
         If checkboxInputUVCL.Checked Then
             ' Bit 7 of register 0 follows the checkbox and bits 6 to 0 pass through unchanged. For
             ' example, 0x2A becomes 0xAA when checked.
-            byteTemp = byteTemp Or &H80
+            byteTemp = byteTemp Or DisableUVCLMask
         Else
             byteTemp = byteTemp And &H7F
         End If
@@ -35,7 +35,7 @@ Partial Public Class D4156
         If radioLockoutID.Checked Then
             ' radioLockoutID and radioEnOTGwID share bit 5 of register 0. This one sets it and
             ' radioEnOTGwID clears it; neither touches the other bits.
-            byteTemp = byteTemp Or &H20
+            byteTemp = byteTemp Or LockoutIDMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -77,7 +77,7 @@ Partial Public Class D4156
             byteTemp = byteTemp And &HE0
             ' The codes do not run in order of current. 0x00 goes with radioU100mA, 0x01 to 0x0E
             ' step from radioU500mA up to radioU3000mA, and 0x0F goes with radioU25mA.
-            byteTemp = byteTemp Or &HF
+            byteTemp = byteTemp Or ILIM25mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -93,7 +93,7 @@ Partial Public Class D4156
         If radioU100mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H0
+            byteTemp = byteTemp Or ILIM100mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -109,7 +109,7 @@ Partial Public Class D4156
         If radioU500mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H1
+            byteTemp = byteTemp Or ILIM500mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -125,7 +125,7 @@ Partial Public Class D4156
         If radioU600mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H2
+            byteTemp = byteTemp Or ILIM600mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -141,7 +141,7 @@ Partial Public Class D4156
         If radioU700mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H3
+            byteTemp = byteTemp Or ILIM700mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -157,7 +157,7 @@ Partial Public Class D4156
         If radioU800mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H4
+            byteTemp = byteTemp Or ILIM800mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -173,7 +173,7 @@ Partial Public Class D4156
         If radioU900mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H5
+            byteTemp = byteTemp Or ILIM900mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -189,7 +189,7 @@ Partial Public Class D4156
         If radioU1000mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H6
+            byteTemp = byteTemp Or ILIM1000mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -205,7 +205,7 @@ Partial Public Class D4156
         If radioU1250mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H7
+            byteTemp = byteTemp Or ILIM1250mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -221,7 +221,7 @@ Partial Public Class D4156
         If radioU1500mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H8
+            byteTemp = byteTemp Or ILIM1500mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -237,7 +237,7 @@ Partial Public Class D4156
         If radioU1750mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H9
+            byteTemp = byteTemp Or ILIM1750mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -253,7 +253,7 @@ Partial Public Class D4156
         If radioU2000mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HA
+            byteTemp = byteTemp Or ILIM2000mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -269,7 +269,7 @@ Partial Public Class D4156
         If radioU2250mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HB
+            byteTemp = byteTemp Or ILIM2250mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -285,7 +285,7 @@ Partial Public Class D4156
         If radioU2500mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HC
+            byteTemp = byteTemp Or ILIM2500mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -301,7 +301,7 @@ Partial Public Class D4156
         If radioU2750mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HD
+            byteTemp = byteTemp Or ILIM2750mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -317,7 +317,7 @@ Partial Public Class D4156
         If radioU3000mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress0.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HE
+            byteTemp = byteTemp Or ILIM3000mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -335,7 +335,7 @@ Partial Public Class D4156
             byteTemp = byteTemp And &HE0
             ' radioUCLPROG1 is the only code with bit 4 set; every fixed limit fits in bits 3 to
             ' 0.
-            byteTemp = byteTemp Or &H1F
+            byteTemp = byteTemp Or ILIMCLPROG1Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress0.Text = "0" + Hex$(byteTemp)
@@ -356,7 +356,7 @@ Partial Public Class D4156
             ' The bits this button does not set come from the text in textboxSubaddress1, so that
             ' text must hold the register's current value.
             byteTemp = Val("&H" + textboxSubaddress1.Text)
-            byteTemp = byteTemp Or &H80
+            byteTemp = byteTemp Or PriorityMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -395,7 +395,7 @@ Partial Public Class D4156
             ' 0x9F clears bits 6 and 5 before the OR, so an earlier timer code cannot leave a
             ' stray bit. For example, 0xE5 becomes 0x85 and then 0xA5.
             byteTemp = byteTemp And &H9F
-            byteTemp = byteTemp Or &H20
+            byteTemp = byteTemp Or Timer8HourMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -430,7 +430,7 @@ Partial Public Class D4156
             byteTemp = Val("&H" + textboxSubaddress1.Text)
             ' ORing 0x60 sets both timer bits whatever they held, so no clearing is needed first.
             ' For example, 0x25 becomes 0x65.
-            byteTemp = byteTemp Or &H60
+            byteTemp = byteTemp Or TimerbitsMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -447,7 +447,7 @@ Partial Public Class D4156
         If radioTimer1.Checked Then
             byteTemp = Val("&H" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &H9F
-            byteTemp = byteTemp Or &H40
+            byteTemp = byteTemp Or Timer1HourMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -468,7 +468,7 @@ Partial Public Class D4156
         If radioW25mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HF
+            byteTemp = byteTemp Or ILIM25mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -484,7 +484,7 @@ Partial Public Class D4156
         If radioW100mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H0
+            byteTemp = byteTemp Or ILIM100mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -500,7 +500,7 @@ Partial Public Class D4156
         If radioW500mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H1
+            byteTemp = byteTemp Or ILIM500mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -516,7 +516,7 @@ Partial Public Class D4156
         If radioW600mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H2
+            byteTemp = byteTemp Or ILIM600mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -532,7 +532,7 @@ Partial Public Class D4156
         If radioW700mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H3
+            byteTemp = byteTemp Or ILIM700mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -548,7 +548,7 @@ Partial Public Class D4156
         If radioW800mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H4
+            byteTemp = byteTemp Or ILIM800mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -564,7 +564,7 @@ Partial Public Class D4156
         If radioW900mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H5
+            byteTemp = byteTemp Or ILIM900mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -580,7 +580,7 @@ Partial Public Class D4156
         If radioW1000mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H6
+            byteTemp = byteTemp Or ILIM1000mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -596,7 +596,7 @@ Partial Public Class D4156
         If radioW1250mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H7
+            byteTemp = byteTemp Or ILIM1250mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -612,7 +612,7 @@ Partial Public Class D4156
         If radioW1500mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H8
+            byteTemp = byteTemp Or ILIM1500mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -628,7 +628,7 @@ Partial Public Class D4156
         If radioW1750mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H9
+            byteTemp = byteTemp Or ILIM1750mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -644,7 +644,7 @@ Partial Public Class D4156
         If radioW2000mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HA
+            byteTemp = byteTemp Or ILIM2000mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -660,7 +660,7 @@ Partial Public Class D4156
         If radioW2250mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HB
+            byteTemp = byteTemp Or ILIM2250mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -676,7 +676,7 @@ Partial Public Class D4156
         If radioW2500mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HC
+            byteTemp = byteTemp Or ILIM2500mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -692,7 +692,7 @@ Partial Public Class D4156
         If radioW2750mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HD
+            byteTemp = byteTemp Or ILIM2750mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -708,7 +708,7 @@ Partial Public Class D4156
         If radioW3000mA.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &HE
+            byteTemp = byteTemp Or ILIM3000mAMask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)
@@ -724,7 +724,7 @@ Partial Public Class D4156
         If radioWCLPROG1.Checked Then
             byteTemp = Val("&h" + textboxSubaddress1.Text)
             byteTemp = byteTemp And &HE0
-            byteTemp = byteTemp Or &H1F
+            byteTemp = byteTemp Or ILIMCLPROG1Mask
         End If
         If byteTemp < 16 Then
             textboxSubaddress1.Text = "0" + Hex$(byteTemp)

@@ -143,53 +143,53 @@ Partial Public Class D4156
         hexdata = Val("&H" & textboxSubaddress0.Text)
         ' Bits 4-0 of Subaddress 0 are the same as the radio controls
         ' Bit 7 is the UVCL enable, Bit 5 is the lockout ID_EN
-        If (hexdata And 128) Then
+        If (hexdata And DisableUVCLMask) Then
             checkboxInputUVCL.Checked = True
         Else
             checkboxInputUVCL.Checked = False
         End If
 
-        If (hexdata And 32) Then
+        If (hexdata And LockoutIDMask) Then
             radioLockoutID.Checked = True
         Else
             radioEnOTGwID.Checked = True
         End If
 
-        hexdata = hexdata And &H1F ' Drop the high bits, as we've already pulled this data
+        hexdata = hexdata And ILIMbitsMask ' Drop the high bits, as we've already pulled this data
 
-        If hexdata = &H1F Then
+        If hexdata = ILIMCLPROG1Mask Then
             radioUCLPROG1.Checked = True
-        ElseIf hexdata = &H0 Then
+        ElseIf hexdata = ILIM100mAMask Then
             radioU100mA.Checked = True
-        ElseIf hexdata = &HF Then
+        ElseIf hexdata = ILIM25mAMask Then
             radioU25mA.Checked = True
-        ElseIf hexdata = &H1 Then
+        ElseIf hexdata = ILIM500mAMask Then
             radioU500mA.Checked = True
-        ElseIf hexdata = &H2 Then
+        ElseIf hexdata = ILIM600mAMask Then
             radioU600mA.Checked = True
-        ElseIf hexdata = &H3 Then
+        ElseIf hexdata = ILIM700mAMask Then
             radioU700mA.Checked = True
-        ElseIf hexdata = &H4 Then
+        ElseIf hexdata = ILIM800mAMask Then
             radioU800mA.Checked = True
-        ElseIf hexdata = &H5 Then
+        ElseIf hexdata = ILIM900mAMask Then
             radioU900mA.Checked = True
-        ElseIf hexdata = &H6 Then
+        ElseIf hexdata = ILIM1000mAMask Then
             radioU1000mA.Checked = True
-        ElseIf hexdata = &H7 Then
+        ElseIf hexdata = ILIM1250mAMask Then
             radioU1250mA.Checked = True
-        ElseIf hexdata = &H8 Then
+        ElseIf hexdata = ILIM1500mAMask Then
             radioU1500mA.Checked = True
-        ElseIf hexdata = &H9 Then
+        ElseIf hexdata = ILIM1750mAMask Then
             radioU1750mA.Checked = True
-        ElseIf hexdata = &HA Then
+        ElseIf hexdata = ILIM2000mAMask Then
             radioU2000mA.Checked = True
-        ElseIf hexdata = &HB Then
+        ElseIf hexdata = ILIM2250mAMask Then
             radioU2250mA.Checked = True
-        ElseIf hexdata = &HC Then
+        ElseIf hexdata = ILIM2500mAMask Then
             radioU2500mA.Checked = True
-        ElseIf hexdata = &HD Then
+        ElseIf hexdata = ILIM2750mAMask Then
             radioU2750mA.Checked = True
-        ElseIf hexdata = &HE Then
+        ElseIf hexdata = ILIM3000mAMask Then
             radioU3000mA.Checked = True
         Else
             radioU100mA.Checked = True
@@ -201,58 +201,58 @@ Partial Public Class D4156
         ' Bits 4-0 of Subaddress 1 are the same as the radio controls
         ' Bit 7 is the Switch, Bit 6:5 Timer Preload
 
-        If (hexdata And &H80) Then
+        If (hexdata And PriorityMask) Then
             radioUSBInput.Checked = True
         Else
             radioWALLInput.Checked = True
         End If
 
-        If ((hexdata And &H60) = &H60) Then
+        If ((hexdata And TimerbitsMask) = TimerbitsMask) Then
             radioTimer2.Checked = True
-        ElseIf (hexdata And &H20) = &H20 Then
+        ElseIf (hexdata And Timer8HourMask) = Timer8HourMask Then
             radioTimer8.Checked = True
-        ElseIf (hexdata And &H40) = &H40 Then
+        ElseIf (hexdata And Timer1HourMask) = Timer1HourMask Then
             radioTimer1.Checked = True
         Else
             radioTimer4.Checked = True
         End If
 
 
-        hexdata = hexdata And &H1F ' Drop the high bits, as we've already pulled this data
+        hexdata = hexdata And ILIMbitsMask ' Drop the high bits, as we've already pulled this data
 
-        If hexdata = &H1F Then
+        If hexdata = ILIMCLPROG1Mask Then
             radioWCLPROG1.Checked = True
-        ElseIf hexdata = &H0 Then
+        ElseIf hexdata = ILIM100mAMask Then
             radioW100mA.Checked = True
-        ElseIf hexdata = &HF Then
+        ElseIf hexdata = ILIM25mAMask Then
             radioW25mA.Checked = True
-        ElseIf hexdata = &H1 Then
+        ElseIf hexdata = ILIM500mAMask Then
             radioW500mA.Checked = True
-        ElseIf hexdata = &H2 Then
+        ElseIf hexdata = ILIM600mAMask Then
             radioW600mA.Checked = True
-        ElseIf hexdata = &H3 Then
+        ElseIf hexdata = ILIM700mAMask Then
             radioW700mA.Checked = True
-        ElseIf hexdata = &H4 Then
+        ElseIf hexdata = ILIM800mAMask Then
             radioW800mA.Checked = True
-        ElseIf hexdata = &H5 Then
+        ElseIf hexdata = ILIM900mAMask Then
             radioW900mA.Checked = True
-        ElseIf hexdata = &H6 Then
+        ElseIf hexdata = ILIM1000mAMask Then
             radioW1000mA.Checked = True
-        ElseIf hexdata = &H7 Then
+        ElseIf hexdata = ILIM1250mAMask Then
             radioW1250mA.Checked = True
-        ElseIf hexdata = &H8 Then
+        ElseIf hexdata = ILIM1500mAMask Then
             radioW1500mA.Checked = True
-        ElseIf hexdata = &H9 Then
+        ElseIf hexdata = ILIM1750mAMask Then
             radioW1750mA.Checked = True
-        ElseIf hexdata = &HA Then
+        ElseIf hexdata = ILIM2000mAMask Then
             radioW2000mA.Checked = True
-        ElseIf hexdata = &HB Then
+        ElseIf hexdata = ILIM2250mAMask Then
             radioW2250mA.Checked = True
-        ElseIf hexdata = &HC Then
+        ElseIf hexdata = ILIM2500mAMask Then
             radioW2500mA.Checked = True
-        ElseIf hexdata = &HD Then
+        ElseIf hexdata = ILIM2750mAMask Then
             radioW2750mA.Checked = True
-        ElseIf hexdata = &HE Then
+        ElseIf hexdata = ILIM3000mAMask Then
             radioW3000mA.Checked = True
         Else
             radioW100mA.Checked = True
@@ -263,57 +263,57 @@ Partial Public Class D4156
         ' Bits 3:2 of Subaddress 2 are the same as the radio controls
         ' Bits 1:0 are Cx Setting
 
-        If ((hexdata And &HC) = &HC) Then
+        If ((hexdata And VfloatMask) = VfloatMask) Then
             radioVFLOAT420.Checked = True
-        ElseIf (hexdata And &H4) = &H4 Then
+        ElseIf (hexdata And Vfloat410Mask) = Vfloat410Mask Then
             radioVFLOAT410.Checked = True
-        ElseIf (hexdata And &H8) = &H8 Then
+        ElseIf (hexdata And Vfloat415Mask) = Vfloat415Mask Then
             radioVFLOAT415.Checked = True
         Else
             radioVFLOAT405.Checked = True
         End If
 
-        If ((hexdata And &H3) = &H3) Then
+        If ((hexdata And CoverXMask) = CoverXMask) Then
             radioCXSET5.Checked = True
-        ElseIf (hexdata And &H1) = &H1 Then
+        ElseIf (hexdata And CoverX20Mask) = CoverX20Mask Then
             radioCXSET20.Checked = True
-        ElseIf (hexdata And &H2) = &H2 Then
+        ElseIf (hexdata And CoverX02Mask) = CoverX02Mask Then
             radioCXSET2.Checked = True
         Else
             radioCXSET10.Checked = True
         End If
 
-        hexdata = hexdata And &HF0 ' Drop the low bits, as we've already pulled this data
+        hexdata = hexdata And ICHARGEMask ' Drop the low bits, as we've already pulled this data
 
-        If hexdata = &HF0 Then
+        If hexdata = ICHARGEMask Then
             radioIcharge100.Checked = True
-        ElseIf hexdata = &HE0 Then
+        ElseIf hexdata = ICHARGE9375Mask Then
             radioIcharge9375.Checked = True
-        ElseIf hexdata = &HD0 Then
+        ElseIf hexdata = ICHARGE8750Mask Then
             radioIcharge8750.Checked = True
-        ElseIf hexdata = &HC0 Then
+        ElseIf hexdata = ICHARGE8125Mask Then
             radioIcharge8125.Checked = True
-        ElseIf hexdata = &HB0 Then
+        ElseIf hexdata = ICHARGE7500Mask Then
             radioIcharge7500.Checked = True
-        ElseIf hexdata = &HA0 Then
+        ElseIf hexdata = ICHARGE6875Mask Then
             radioIcharge6875.Checked = True
-        ElseIf hexdata = &H90 Then
+        ElseIf hexdata = ICHARGE6250Mask Then
             radioIcharge6250.Checked = True
-        ElseIf hexdata = &H80 Then
+        ElseIf hexdata = ICHARGE5625Mask Then
             radioIcharge5625.Checked = True
-        ElseIf hexdata = &H70 Then
+        ElseIf hexdata = ICHARGE5000Mask Then
             radioIcharge5000.Checked = True
-        ElseIf hexdata = &H60 Then
+        ElseIf hexdata = ICHARGE4375Mask Then
             radioIcharge4375.Checked = True
-        ElseIf hexdata = &H50 Then
+        ElseIf hexdata = ICHARGE3750Mask Then
             radioIcharge3750.Checked = True
-        ElseIf hexdata = &H40 Then
+        ElseIf hexdata = ICHARGE3125Mask Then
             radioIcharge3125.Checked = True
-        ElseIf hexdata = &H30 Then
+        ElseIf hexdata = ICHARGE2500Mask Then
             radioIcharge2500.Checked = True
-        ElseIf hexdata = &H20 Then
+        ElseIf hexdata = ICHARGE1875Mask Then
             radioIcharge1875.Checked = True
-        ElseIf hexdata = &H10 Then
+        ElseIf hexdata = ICHARGE1250Mask Then
             radioIcharge1250.Checked = True
         ElseIf hexdata = &H0 Then
             radioIcharge0000.Checked = True
@@ -325,7 +325,7 @@ Partial Public Class D4156
         ' Bit 4 = ID Detect
         ' Bit 3 = EN_OTG_BOOST
 
-        If (hexdata And &H10) = &H10 Then
+        If (hexdata And IDDetectMask) = IDDetectMask Then
             checkboxIDDETECT.Checked = True
             checkboxIDDETECT.BackColor = System.Drawing.Color.Green
             checkboxIDDETECT.Text = "ID Detect = Enable OTG Boost Regulator"
@@ -335,7 +335,7 @@ Partial Public Class D4156
             checkboxIDDETECT.Text = "ID Detect = Do Not Enable OTG Boost Regulator"
         End If
 
-        If (hexdata And &H8) = &H8 Then
+        If (hexdata And EnBoostMask) = EnBoostMask Then
             checkboxENBOOST.Checked = True
             checkboxENBOOST.BackColor = System.Drawing.Color.Green
             checkboxENBOOST.Text = "OTG Boost Regulator Enabled"
@@ -345,17 +345,17 @@ Partial Public Class D4156
             checkboxENBOOST.Text = "OTG Boost Regulator Not Enabled"
         End If
 
-        If (hexdata And &H6) = &H6 Then
+        If (hexdata And NTCSTATMask) = NTCSTATMask Then
             textboxNTCStatus.Text = "Overtemperature"
             checkboxNTCSTAT.Checked = True
             checkboxNTCSTAT.BackColor = System.Drawing.Color.Red
             checkboxNTCSTAT.Text = "NTC Temperature Over 60°C"
-        ElseIf (hexdata And &H2) = &H2 Then
+        ElseIf (hexdata And NTCSTATColdMask) = NTCSTATColdMask Then
             textboxNTCStatus.Text = "NTC too cold to charge"
             checkboxNTCSTAT.Checked = False
             checkboxNTCSTAT.BackColor = System.Drawing.Color.Yellow
             checkboxNTCSTAT.Text = "NTC Temperature Below 0°C"
-        ElseIf (hexdata And &H4) = &H4 Then
+        ElseIf (hexdata And NTCSTATHotMask) = NTCSTATHotMask Then
             textboxNTCStatus.Text = "NTC too hot to charge"
             checkboxNTCSTAT.Checked = False
             checkboxNTCSTAT.BackColor = System.Drawing.Color.Yellow
@@ -369,7 +369,7 @@ Partial Public Class D4156
 
         ' We now have bits 7:5 left which can only be data bits
         ' Update Status bits
-        hexdata = (hexdata And &HE0) >> 5 ' Drop the low bits, as we've already pulled this data
+        hexdata = (hexdata And ChargerStatusMask) >> 5 ' Drop the low bits, as we've already pulled this data
         If PreviousChargerStatus = 8 Then
             PreviousChargerStatus = hexdata
         ElseIf (PreviousChargerStatus <> hexdata) And (InterruptFlag.Text <> "Interrupt Pending") Then
@@ -421,7 +421,7 @@ Partial Public Class D4156
         ' Bit 4 = Input Current Limit Active
         ' Bit 3 = Input UVCL Active
 
-        If (hexdata And &H80) = &H80 Then
+        If (hexdata And EXTPWRGDMask) = EXTPWRGDMask Then
             checkboxEXTPWRGD.Checked = True
             checkboxEXTPWRGD.BackColor = System.Drawing.Color.Green
             checkboxEXTPWRGD.Text = "External Power Available"
@@ -431,7 +431,7 @@ Partial Public Class D4156
             checkboxEXTPWRGD.Text = "External Power Not Available"
         End If
 
-        If (hexdata And &H40) = &H40 Then
+        If (hexdata And USBSENSGDMask) = USBSENSGDMask Then
             checkboxUSBSENSGD.Checked = True
             checkboxUSBSENSGD.BackColor = System.Drawing.Color.Green
             checkboxUSBSENSGD.Text = "USB Input Power Available"
@@ -441,7 +441,7 @@ Partial Public Class D4156
             checkboxUSBSENSGD.Text = "USB Input Power Not Available"
         End If
 
-        If (hexdata And &H20) = &H20 Then
+        If (hexdata And WALLSENSGDMask) = WALLSENSGDMask Then
             checkboxWALLSENSGD.Checked = True
             checkboxWALLSENSGD.BackColor = System.Drawing.Color.Green
             checkboxWALLSENSGD.Text = "WALL Power Available"
@@ -451,7 +451,7 @@ Partial Public Class D4156
             checkboxWALLSENSGD.Text = "WALL Power Not Available"
         End If
 
-        If (hexdata And &H10) = &H10 Then ' Input Current Limit?
+        If (hexdata And AtILIMMask) = AtILIMMask Then ' Input Current Limit?
             checkboxATILIM.Checked = True
             checkboxATILIM.BackColor = System.Drawing.Color.Red
             checkboxATILIM.Text = "Input Current Limit Detected"
@@ -461,7 +461,7 @@ Partial Public Class D4156
             checkboxATILIM.Text = "Input Current Limit Not Detected"
         End If
 
-        If (hexdata And &H8) = &H8 Then ' Input UVCL Active?
+        If (hexdata And AtUVCLMask) = AtUVCLMask Then ' Input UVCL Active?
             checkboxINPUTUVCLACTIVE.Checked = True
             checkboxINPUTUVCLACTIVE.BackColor = System.Drawing.Color.Red
             checkboxINPUTUVCLACTIVE.Text = "Input UV Current Limit Detected"
@@ -471,7 +471,7 @@ Partial Public Class D4156
             checkboxINPUTUVCLACTIVE.Text = "Input UV Current Limit Not Detected"
         End If
 
-        If (hexdata And &H4) = &H4 Then ' Input OVP?
+        If (hexdata And OVPActiveMask) = OVPActiveMask Then ' Input OVP?
             checkboxOVPACTIVE.Checked = True
             checkboxOVPACTIVE.BackColor = System.Drawing.Color.Red
             checkboxOVPACTIVE.Text = "Input OverVoltage Detected"
@@ -481,11 +481,11 @@ Partial Public Class D4156
             checkboxOVPACTIVE.Text = "Input OverVoltage Not Detected"
         End If
 
-        If (hexdata And &H2) = &H2 Then
+        If (hexdata And OTGFaultMask) = OTGFaultMask Then
             checkboxOTGFAULT.Checked = True
             checkboxOTGFAULT.BackColor = System.Drawing.Color.Red
             checkboxOTGFAULT.Text = "OTG Boost Regulator Fault Detected"
-        ElseIf (Val("&H" & textboxSubaddress3.Text) And &H8) Then
+        ElseIf (Val("&H" & textboxSubaddress3.Text) And EnBoostMask) Then
             checkboxOTGFAULT.Checked = False
             checkboxOTGFAULT.BackColor = System.Drawing.Color.Green
             checkboxOTGFAULT.Text = "OTG Boost Regulator Operating Normally"
@@ -495,7 +495,7 @@ Partial Public Class D4156
             checkboxOTGFAULT.Text = "OTG Regulator Not On"
         End If
 
-        If (hexdata And &H1) = &H1 Then
+        If (hexdata And BadCellMask) = BadCellMask Then
             checkboxBADCELL.Checked = True
             checkboxBADCELL.BackColor = System.Drawing.Color.Red
             checkboxBADCELL.Text = "Bad Battery Cell Detected"
@@ -525,37 +525,37 @@ Partial Public Class D4156
         ' Bit 2 is The UNMASK_INPUT_UVCL bit
         ' Bit 1 is the user force OTG bit
 
-        If (hexdata And &H80) = &H80 Then
+        If (hexdata And ChargerInterruptMask) = ChargerInterruptMask Then
             checkboxUNMASKCHARGER.Checked = True
         Else
             checkboxUNMASKCHARGER.Checked = False
         End If
-        If (hexdata And &H40) = &H40 Then
+        If (hexdata And FaultsInterruptMask) = FaultsInterruptMask Then
             checkboxUNMASKFAULTS.Checked = True
         Else
             checkboxUNMASKFAULTS.Checked = False
         End If
-        If (hexdata And &H20) = &H20 Then
+        If (hexdata And ExtpowerInterruptMask) = ExtpowerInterruptMask Then
             checkboxUNMASKEXTPOWER.Checked = True
         Else
             checkboxUNMASKEXTPOWER.Checked = False
         End If
-        If (hexdata And &H10) = &H10 Then
+        If (hexdata And OTGInterruptMask) = OTGInterruptMask Then
             checkboxUNMASKOTG.Checked = True
         Else
             checkboxUNMASKOTG.Checked = False
         End If
-        If (hexdata And &H8) = &H8 Then
+        If (hexdata And AtILIMInterruptMask) = AtILIMInterruptMask Then
             checkboxUNMASKATILIM.Checked = True
         Else
             checkboxUNMASKATILIM.Checked = False
         End If
-        If (hexdata And &H4) = &H4 Then
+        If (hexdata And InputUVCLInterruptMask) = InputUVCLInterruptMask Then
             checkboxUNMASKINPUTUVCL.Checked = True
         Else
             checkboxUNMASKINPUTUVCL.Checked = False
         End If
-        If (hexdata And &H2) = &H2 Then
+        If (hexdata And ForceOTGBoostMask) = ForceOTGBoostMask Then
             checkboxUSERFORCEOTG.Checked = True
         Else
             checkboxUSERFORCEOTG.Checked = False
@@ -578,7 +578,7 @@ Partial Public Class D4156
             checkboxLOWBAT.Checked = True
             checkboxLOWBAT.BackColor = System.Drawing.Color.Yellow
             checkboxLOWBAT.Text = "Low Battery Detect Not Valid"
-        ElseIf (hexdata And &H1) = &H1 Then
+        ElseIf (hexdata And LowBatMask) = LowBatMask Then
             checkboxLOWBAT.Checked = True
             checkboxLOWBAT.BackColor = System.Drawing.Color.Red
             checkboxLOWBAT.Text = "Low Battery Detected"
@@ -598,7 +598,7 @@ Partial Public Class D4156
         Dim hexdata As Byte = Val("&H" & Strings.Left(DC590B.strReadBuffer, 2))
         DC590B.FTDIsend("MI") ' Set up for ASCII output display
 
-        If (hexdata And &H8) = 0 Then
+        If (hexdata And GPIO1StatusMask) = 0 Then
             InterruptFlag.Text = "Interrupt Pending"
             InterruptFlag.BackColor = System.Drawing.Color.Red
         Else

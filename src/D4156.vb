@@ -35,7 +35,7 @@ Partial Public Class D4156
     ''' either one.
     ''' </summary>
     Private Const Timer8HourMask As Byte = &H20
-    Private Const Timer1Hourmask As Byte = &H40
+    Private Const Timer1HourMask As Byte = &H40
     Private Const ILIMbitsMask As Byte = &H1F
     Private Const ILIM25mAMask As Byte = &HF
     Private Const ILIM100mAMask As Byte = &H0
