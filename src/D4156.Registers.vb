@@ -6,10 +6,8 @@ Partial Public Class D4156
 
     Public Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim exitcode As DialogResult
-
         If DC590B.FTDIopenbyname("USB SERIAL CONTROLLER") = "Open failed" Then
-            exitcode = MessageBox.Show("OBDEREN4156 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show("OBDEREN4156 GUI: DC590 board not found!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End
         End If
 
@@ -44,8 +42,8 @@ Partial Public Class D4156
             Dim OBDEREN4155NewData As New OBDEREN4155PersistentData
 
             Using inputstream As New FileStream("OBDEREN4156Data.dat", FileMode.Open)
-                Dim abf As New BinaryFormatter
-                OBDEREN4155NewData = abf.Deserialize(inputstream)
+                Dim formatter As New BinaryFormatter
+                OBDEREN4155NewData = formatter.Deserialize(inputstream)
                 beta = OBDEREN4155NewData.Beta
                 Rclprog1 = OBDEREN4155NewData.RCLPROG1
                 Rclprog2 = OBDEREN4155NewData.RCLPROG2
